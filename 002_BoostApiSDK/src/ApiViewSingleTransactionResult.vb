@@ -1,0 +1,20 @@
+''' <summary>
+''' One transaction. linkTransactionTime is a String, unlike transactionTime, so it is not held as a
+''' date.
+''' </summary>
+Public Class ApiViewSingleTransactionResult
+    Public Property merchantId As String
+    Public Property outletId As String
+    Public Property posId As String
+    Public Property posRefNum As String
+    Public Property transactionType As String
+    Public Property amount As Single
+    Public Property transactionTime As Date
+    Public Property boostRefNum As String
+    Public Property customerLast4DigitMSISDN As String
+    Public Property transactionStatus As String
+    Public Property linkBoostRefNum As String
+    Public Property linkTransactionTime As String
+    Public Property requestId As String
+    Public Property initiatorAlias As String
+End Class

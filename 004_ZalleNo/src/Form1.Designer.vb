@@ -1,0 +1,57 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtServerName As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkAutoStart As System.Windows.Forms.CheckBox
+    Friend WithEvents btnPOST As System.Windows.Forms.Button
+    Friend WithEvents TimerAuto As System.Windows.Forms.Timer
+    Friend WithEvents lblNextRun As System.Windows.Forms.Label
+    Friend WithEvents lstLog As System.Windows.Forms.ListBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents btnCreateSocket As System.Windows.Forms.Button
+    Friend WithEvents lblTo As System.Windows.Forms.Label
+    Friend WithEvents edtToPort As System.Windows.Forms.TextBox
+    Friend WithEvents edtFromPort As System.Windows.Forms.TextBox
+    Friend WithEvents lblPortFrom As System.Windows.Forms.Label
+    Friend WithEvents rtbConn As System.Windows.Forms.TextBox
+    Friend WithEvents btnExport As System.Windows.Forms.Button
+    Friend WithEvents ServerDB As ZalleNo.ServerDB
+    Friend WithEvents lblCounter As System.Windows.Forms.Label
+    Friend WithEvents txtCounter As System.Windows.Forms.TextBox
+    Friend WithEvents bnImport As System.Windows.Forms.Button
+    Friend WithEvents BSServerDB As System.Windows.Forms.BindingSource
+    Friend WithEvents AcSmTableAdapter As ZalleNo.ServerDBTableAdapters.AcSmTableAdapter
+    Friend WithEvents AcCshInOutTableAdapter As ZalleNo.ServerDBTableAdapters.AcCshInOutTableAdapter
+    Friend WithEvents AcCshCntTableAdapter As ZalleNo.ServerDBTableAdapters.AcCshCntTableAdapter
+    Friend WithEvents AcCSMPOSUploadTableAdapter As ZalleNo.ServerDBTableAdapters.AcCSMPOSUploadTableAdapter
+    Friend WithEvents AcCSDPOSUploadTableAdapter As ZalleNo.ServerDBTableAdapters.AcCSDPOSUploadTableAdapter
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents lblExportDir As System.Windows.Forms.Label
+    Friend WithEvents txtExportDir As System.Windows.Forms.TextBox
+    Friend WithEvents btnLookupExportDir As System.Windows.Forms.Button
+    Friend WithEvents lblImportDir As System.Windows.Forms.Label
+    Friend WithEvents txtImportDir As System.Windows.Forms.TextBox
+    Friend WithEvents btnLookupImportDir As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents btnLookup As System.Windows.Forms.Button
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents chkWinTrusted As System.Windows.Forms.CheckBox
+    Friend WithEvents btnOk As System.Windows.Forms.Button
+    Friend WithEvents chkiCenterAsBackend As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSmartiCenterExport As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCheckUpdates As System.Windows.Forms.Button
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtBoostApiToken As System.Windows.Forms.TextBox
+    Friend WithEvents btnBoostRefreshToken As System.Windows.Forms.Button
+    Friend WithEvents TimerBoostRefreshToken As System.Windows.Forms.Timer
+    Friend WithEvents TimerWeChatRefreshToken As System.Windows.Forms.Timer
+    Private WithEvents connectionManager As RemObjects.DataAbstract.Server.ConnectionManager
+End Class
