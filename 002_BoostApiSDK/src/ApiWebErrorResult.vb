@@ -1,0 +1,15 @@
+''' <summary>
+''' The OAuth-style error body the Boost server sends: "error" and "error_description".
+''' </summary>
+Public Class ApiWebErrorResult
+    Inherits ApiErrorResult
+    Public Property [error] As String
+    Public Property error_description As String
+
+    Public Overrides Function GetErrorMessage() As String
+        Return error_description
+    End Function
+    Public Overrides Function GetErrorCode() As String
+        Return [error]
+    End Function
+End Class
