@@ -79,21 +79,22 @@ Public Class RalsaTraTests
         Assert.Equal("123", client.Headers("X-Timestamp"))
     End Sub
 
+End Class
+
+<Collection("Gateways")>
+Public Class RalsaTraServiceTests
+    Private ReadOnly _gateways As GatewayFixture
+
+    Public Sub New(gateways As GatewayFixture)
+        _gateways = gateways
+    End Sub
+
     <Fact>
     Public Sub SimpleRequestPostsItsJsonToTheLocalService()
-        Dim listener As New HttpListener
-        listener.Prefixes.Add("http://localhost:7500/json/")
-        listener.Start()
-        Dim body As String = Nothing
-        Dim serve = Task.Run(Sub()
-                                 Dim ctx = listener.GetContext()
-                                 body = New StreamReader(ctx.Request.InputStream).ReadToEnd()
-                                 ctx.Response.Close()
-                             End Sub)
         SendSimpleRequest()
-        serve.Wait(5000)
-        listener.Stop()
-        Assert.Contains("""method"": ""ROService.GetTableStructure""", body)
+        SyncLock _gateways.Log
+            Assert.Contains(_gateways.Log, Function(l) l.StartsWith("POST /json ") AndAlso l.Contains("""method"": ""ROService.GetTableStructure"""))
+        End SyncLock
     End Sub
 
 End Class

@@ -29,11 +29,18 @@ Public Module ApiUrl
         ' Staging is the fallback; only a False SANDBOX_MODE picks the live host.
         Dim result As String = "https://stage-wallet.boostorium.com"
         If GlobalSetting.SANDBOX_MODE Then
-            result = "https://stage-wallet.boostorium.com"
+            result = SandboxHost()
         Else
             result = "https://wallet.boost-my.com"
         End If
         Return result
+    End Function
+
+    ''' <summary>
+    ''' The sandbox host; the calling program's appSettings key "BoostSandboxUrl" may point it elsewhere.
+    ''' </summary>
+    Private Function SandboxHost() As String
+        Return If(System.Configuration.ConfigurationManager.AppSettings("BoostSandboxUrl"), "https://stage-wallet.boostorium.com")
     End Function
 
     Public ReadOnly Property PostAuthenticationURL As String
@@ -60,7 +67,7 @@ Public Module ApiUrl
     Private Function GetBaseUrl() As String
         Dim result As String = "https://stage-wallet.boostorium.com/api/v1.0"
         If GlobalSetting.SANDBOX_MODE Then
-            result = "https://stage-wallet.boostorium.com/api/v1.0"
+            result = SandboxHost() & "/api/v1.0"
         Else
             result = "https://wallet.boost-my.com/api/v1.0"
         End If

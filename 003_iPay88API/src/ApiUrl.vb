@@ -6,7 +6,8 @@ Public Module ApiUrl
     Private Function GetBaseUrl() As String
         Dim result As String = "https://sandbox.ipay88.com.my"
         If GlobalSetting.SANDBOX_MODE Then
-            result = "https://sandbox.ipay88.com.my"
+            ' The calling program's appSettings key "iPay88SandboxUrl" may point the sandbox elsewhere.
+            result = If(System.Configuration.ConfigurationManager.AppSettings("iPay88SandboxUrl"), result)
         Else
             result = "https://payment.ipay88.com.my"
         End If

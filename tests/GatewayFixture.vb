@@ -1,0 +1,58 @@
+Imports System.IO
+Imports System.Net.Sockets
+
+''' <summary>
+''' Starts the gateway stand-in (stubs/Gateways) on port 7500 for the tests of the "Gateways"
+''' collection, and keeps what it logs.
+''' </summary>
+Public Class GatewayFixture
+    Implements IDisposable
+
+    Public Const BoostKey As String = "test-key", BoostSecret As String = "test-secret", MerchantKey As String = "mkey"
+    Public ReadOnly Log As New List(Of String)
+    Private _process As Process
+
+    Public Shared ReadOnly Property RepoRoot As String
+        Get
+            Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+        End Get
+    End Property
+
+    Public Sub New()
+        Start()
+    End Sub
+
+    Public Sub Start()
+        Dim info As New ProcessStartInfo("dotnet", String.Join(" ", Path.Combine(RepoRoot, "stubs", "Gateways", "bin", "Debug", "net10.0", "Gateways.dll"), "7500", BoostKey, BoostSecret, MerchantKey))
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        _process = Process.Start(info)
+        AddHandler _process.OutputDataReceived, Sub(s, e)
+                                                    SyncLock Log
+                                                        If e.Data IsNot Nothing Then Log.Add(e.Data)
+                                                    End SyncLock
+                                                End Sub
+        _process.BeginOutputReadLine()
+        Dim sw = Stopwatch.StartNew()
+        Do
+            Try
+                Using client As New TcpClient("127.0.0.1", 7500)
+                End Using
+                Exit Do
+            Catch ex As SocketException When sw.ElapsedMilliseconds < 20000
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+    End Sub
+
+    Public Sub [Stop]() Implements IDisposable.Dispose
+        _process.Kill()
+        _process.WaitForExit()
+    End Sub
+
+End Class
+
+<CollectionDefinition("Gateways")>
+Public Class GatewayCollection
+    Implements ICollectionFixture(Of GatewayFixture)
+End Class
