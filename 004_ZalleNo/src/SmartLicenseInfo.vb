@@ -14,7 +14,7 @@ Public Class SmartLicenseInfo
 
     Private Shared FInstance As SmartLicenseInfo
     Private FLicenseRockeyNumber As Integer
-    Private FSLRLicenseReader As SmartLicenseReader
+    Private FSLRLicenseReader As SLR.SmartLicenseReader
     Public Enum SystemEvaluationLicenseType As Integer
         Full_Version = 0
         General_Retail = 1
@@ -69,7 +69,7 @@ Public Class SmartLicenseInfo
     End Function
 
     Public Sub InitLicenseInfo()
-        FSLRLicenseReader = New SmartLicenseReader
+        FSLRLicenseReader = New SLR.SmartLicenseReader
         With FSLRLicenseReader
             ' SmartBizSQL is checked first, so it wins when both editions are activated.
             .FindLicenseByName("SmartBizSQL")
