@@ -89,6 +89,12 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The server stops listening and the tray icon goes away with the form.
+        serverChannel.Active = False
+        nfiServer.Visible = False
+    End Sub
+
     Private Sub nfiServer_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles nfiServer.DoubleClick
         Visible = True
     End Sub

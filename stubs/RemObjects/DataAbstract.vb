@@ -144,8 +144,10 @@ Namespace RemObjects.DataAbstract.Server
             aContainer.Add(Me)
         End Sub
 
+        <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
         Public Sub Load()
-            Dim fileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileNameWithoutExtension(Reflection.Assembly.GetEntryAssembly().Location) & ".daConnections")
+            ' The program is the assembly that loads its connections (ZalleNo.exe: ZalleNo.daConnections).
+            Dim fileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Reflection.Assembly.GetCallingAssembly().GetName().Name & ".daConnections")
             ConnectionStrings.Clear()
             Dim text = File.ReadAllText(fileName)
             For Each match As Match In Regex.Matches(text, "<Connection\s+Name=""([^""]*)""[^>]*>.*?<ConnectionString>(.*?)</ConnectionString>", RegexOptions.Singleline)

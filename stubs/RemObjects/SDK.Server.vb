@@ -70,7 +70,7 @@ Namespace RemObjects.SDK.Server
     End Class
 
     ''' <summary>
-    ''' Listens on HTTP at Port while Active is True (127.0.0.1 and localhost). A POST to
+    ''' Listens on HTTP at Port (127.0.0.1) while Active is True. A POST to
     ''' /&lt;dispatcher name&gt; carries a message; the service whose ServiceAttribute.Name is the
     ''' message's interface is created through its activator (the class named
     ''' &lt;service&gt;_Activator) and its invoker's Invoke_&lt;message&gt; writes the reply.
@@ -109,12 +109,11 @@ Namespace RemObjects.SDK.Server
                 If value Then
                     _listener = New HttpListener
                     _listener.Prefixes.Add("http://127.0.0.1:" & _port & "/")
-                    _listener.Prefixes.Add("http://localhost:" & _port & "/")
                     _listener.Start()
                     Dim listener = _listener
                     Threading.Tasks.Task.Run(Sub() Listen(listener))
                 Else
-                    _listener.Close()
+                    _listener.Abort()
                     _listener = Nothing
                 End If
             End Set
