@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+
+''' <summary>
+''' Runs ZalleNo's main form as My.Application does (its default instance, from its output folder,
+''' under Xvfb) on a UI thread of its own, raises its controls' events as a user's clicks do, and
+''' answers the dialogs a handler opens.
+''' </summary>
+Public Class Form1Driver
+    Implements IDisposable
+
+    Private Const Flags As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Public ReadOnly Form As Form
+    Private ReadOnly _ui As Thread
+
+    Public Sub New()
+        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        Dim shown As New ManualResetEventSlim()
+        Dim created As Form = Nothing
+        _ui = New Thread(Sub()
+                             Dim myProject = GetType(ZalleNo.SmartUpdaterInfo).Assembly.GetType("ZalleNo.My.MyProject")
+                             Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+                             created = CType(forms.GetType().GetProperty("Form1").GetValue(forms), Form)
+                             AddHandler created.Shown, Sub() shown.Set()
+                             Application.Run(created)
+                         End Sub)
+        _ui.SetApartmentState(ApartmentState.STA)
+        _ui.Start()
+        Assert.True(shown.Wait(120000), "Form1 was not shown")
+        Form = created
+    End Sub
+
+    ''' <summary>A control or component of the form, by its field name.</summary>
+    Public Function Item(Of T)(name As String) As T
+        Return CType(Form.GetType().GetProperty(name, Flags).GetValue(Form), T)
+    End Function
+
+    ''' <summary>Runs code on the form's UI thread.</summary>
+    Public Function OnUi(Of T)(work As Func(Of T)) As T
+        Return CType(Form.Invoke(work), T)
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's event (OnClick, OnValidating, …) on the UI thread and answers each modal
+    ''' dialog it opens: answer (when given) acts on the dialog, then it is closed. Returns the
+    ''' messages of the message boxes.
+    ''' </summary>
+    Public Function Raise(controlName As String, Optional handler As String = "OnClick", Optional args As EventArgs = Nothing, Optional answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim control = Item(Of Control)(controlName)
+        Dim method = GetType(Control).GetMethod(handler, Flags)
+        Dim running = Form.BeginInvoke(New MethodInvoker(Sub() method.Invoke(control, {If(args, EventArgs.Empty)})))
+        Dim messages As New List(Of String)
+        Dim sw = Stopwatch.StartNew()
+        While Not running.IsCompleted AndAlso sw.ElapsedMilliseconds < 60000
+            Form.Invoke(New MethodInvoker(Sub()
+                                              For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form AndAlso f.Modal).ToList()
+                                                  Dim text = dialog.GetType().GetField("msgbox_text", Flags)
+                                                  If text IsNot Nothing Then messages.Add(CStr(text.GetValue(dialog)))
+                                                  If answer IsNot Nothing Then answer(dialog)
+                                                  If dialog.Visible Then dialog.Close()
+                                              Next
+                                          End Sub))
+            Thread.Sleep(100)
+        End While
+        Form.EndInvoke(running)
+        Return messages
+    End Function
+
+    ''' <summary>Closes the form as Terminate does and waits for the program's loop to end.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Form.IsDisposed Then Form.Invoke(New MethodInvoker(AddressOf Form.Close))
+        Assert.True(_ui.Join(30000))
+    End Sub
+
+End Class
