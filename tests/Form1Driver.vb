@@ -13,10 +13,30 @@ Public Class Form1Driver
 
     Private Const Flags As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Public ReadOnly Form As Form
+    ''' <summary>The titles of the dialogs the last Raise answered.</summary>
+    Public ReadOnly Captions As New List(Of String)
+    ''' <summary>What the last Raise's handler threw, if anything.</summary>
+    Public LastError As Exception
     Private ReadOnly _ui As Thread
 
     Public Sub New()
+        Me.New(Nothing)
+    End Sub
+
+    ''' <param name="settings">
+    ''' My.Settings values to use. Hosted by the test runner the program has no entry assembly, so
+    ''' Mono's settings provider finds no .exe.config and keeps the designer defaults; the values
+    ''' its ZalleNo.exe.config would hold are given here instead.
+    ''' </param>
+    Protected Sub New(settings As Dictionary(Of String, Object))
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        If settings IsNot Nothing Then
+            Dim mySettings = GetType(ZalleNo.SmartUpdaterInfo).Assembly.GetType("ZalleNo.My.MySettings")
+            Dim current = CType(mySettings.GetProperty("Default", BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+            For Each setting In settings
+                current(setting.Key) = setting.Value
+            Next
+        End If
         Dim shown As New ManualResetEventSlim()
         Dim created As Form = Nothing
         _ui = New Thread(Sub()
@@ -52,19 +72,29 @@ Public Class Form1Driver
         Dim method = GetType(Control).GetMethod(handler, Flags)
         Dim running = Form.BeginInvoke(New MethodInvoker(Sub() method.Invoke(control, {If(args, EventArgs.Empty)})))
         Dim messages As New List(Of String)
+        Captions.Clear()
         Dim sw = Stopwatch.StartNew()
         While Not running.IsCompleted AndAlso sw.ElapsedMilliseconds < 60000
             Form.Invoke(New MethodInvoker(Sub()
                                               For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form AndAlso f.Modal).ToList()
                                                   Dim text = dialog.GetType().GetField("msgbox_text", Flags)
                                                   If text IsNot Nothing Then messages.Add(CStr(text.GetValue(dialog)))
+                                                  Captions.Add(dialog.Text)
                                                   If answer IsNot Nothing Then answer(dialog)
                                                   If dialog.Visible Then dialog.Close()
                                               Next
                                           End Sub))
             Thread.Sleep(100)
         End While
-        Form.EndInvoke(running)
+        LastError = Nothing
+        Try
+            Form.EndInvoke(running)
+        Catch ex As Exception
+            LastError = ex
+            While TypeOf LastError Is TargetInvocationException
+                LastError = LastError.InnerException
+            End While
+        End Try
         Return messages
     End Function
 

@@ -8,7 +8,7 @@ Imports System.Net.Sockets
 Public Class GatewayFixture
     Implements IDisposable
 
-    Public Const BoostKey As String = "test-key", BoostSecret As String = "test-secret", MerchantKey As String = "mkey"
+    Public Const BoostKey As String = "BOOST_KEY", BoostSecret As String = "BOOST_SECRET", MerchantKey As String = "mkey"
     Public ReadOnly Log As New List(Of String)
     Private _process As Process
 

@@ -3384,7 +3384,7 @@ Partial Public Class ServerDB
             MyBase.Columns.Add(Me.columnDocumentNo)
             Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocumentDate)
-            Me.columnDocumentTime = New Global.System.Data.DataColumn("DocumentTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDocumentTime = New Global.System.Data.DataColumn("DocumentTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocumentTime)
             Me.columnCashierId = New Global.System.Data.DataColumn("CashierId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCashierId)
@@ -3531,10 +3531,10 @@ Partial Public Class ServerDB
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property DocumentTime() As String
+        Public Property DocumentTime() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableAcCshInOut.DocumentTimeColumn),String)
+                    Return CType(Me(Me.tableAcCshInOut.DocumentTimeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DocumentTime' in table 'AcCshInOut' is DBNull.", e)
                 End Try

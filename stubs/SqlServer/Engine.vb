@@ -92,9 +92,9 @@ Public Class Engine
                         reply.WriteDone(done, If(reader.RecordsAffected >= 0, &H10US, 0US), Math.Max(0, reader.RecordsAffected))
                     End Using
                 End Using
-            Catch ex As SqliteException
+            Catch ex As Exception
                 reply = New TdsWriter
-                reply.WriteError(If(ex.SqliteErrorCode = 2812, 2812, 50000), ex.Message, 16)
+                reply.WriteError(If(TypeOf ex Is SqliteException AndAlso CType(ex, SqliteException).SqliteErrorCode = 2812, 2812, 50000), ex.Message, 16)
                 reply.WriteDone(If(isRpc, CByte(&HFE), done), 2, 0)
                 Return reply.ToArray()
             End Try

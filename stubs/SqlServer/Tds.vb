@@ -168,6 +168,15 @@ Public Class TdsReader
                 If type = &HE7 OrElse type = &HEF Then Return Encoding.Unicode.GetString(bytes)
                 If type = &HA7 OrElse type = &HAF Then Return Encoding.Latin1.GetString(bytes)
                 Return bytes
+            Case &H23, &H63, &H22 ' text, ntext, image
+                ReadInt32()
+                If type <> &H22 Then ReadBytes(5) ' collation
+                Dim length = ReadInt32()
+                If length = -1 Then Return DBNull.Value
+                Dim bytes = ReadBytes(length)
+                If type = &H63 Then Return Encoding.Unicode.GetString(bytes)
+                If type = &H23 Then Return Encoding.Latin1.GetString(bytes)
+                Return bytes
             Case &H26 ' INTN
                 ReadByte()
                 Select Case ReadByte()
