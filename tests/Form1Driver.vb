@@ -63,14 +63,14 @@ Public Class Form1Driver
     End Function
 
     ''' <summary>
-    ''' Raises a control's event (OnClick, OnValidating, …) on the UI thread and answers each modal
+    ''' Raises a control's or component's event (OnClick, OnValidating, OnTick, …) on the UI thread and answers each modal
     ''' dialog it opens: answer (when given) acts on the dialog, then it is closed. Returns the
     ''' messages of the message boxes.
     ''' </summary>
     Public Function Raise(controlName As String, Optional handler As String = "OnClick", Optional args As EventArgs = Nothing, Optional answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim control = Item(Of Control)(controlName)
-        Dim method = GetType(Control).GetMethod(handler, Flags)
-        Dim running = Form.BeginInvoke(New MethodInvoker(Sub() method.Invoke(control, {If(args, EventArgs.Empty)})))
+        Dim target = Item(Of Object)(controlName)
+        Dim method = target.GetType().GetMethod(handler, Flags)
+        Dim running = Form.BeginInvoke(New MethodInvoker(Sub() method.Invoke(target, {If(args, EventArgs.Empty)})))
         Dim messages As New List(Of String)
         Captions.Clear()
         Dim sw = Stopwatch.StartNew()
@@ -98,9 +98,9 @@ Public Class Form1Driver
         Return messages
     End Function
 
-    ''' <summary>Closes the form as Terminate does and waits for the program's loop to end.</summary>
+    ''' <summary>Closes the program with the tray menu's Terminate and waits for its loop to end.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Form.IsDisposed Then Form.Invoke(New MethodInvoker(AddressOf Form.Close))
+        If Not Form.IsDisposed Then Form.Invoke(New MethodInvoker(Sub() Item(Of ToolStripMenuItem)("TerminateToolStripMenuItem").PerformClick()))
         Assert.True(_ui.Join(30000))
     End Sub
 

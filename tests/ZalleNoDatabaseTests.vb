@@ -105,20 +105,33 @@ Public Class ZalleNoDatabaseTests
     End Sub
 
     <Fact>
-    Public Sub PostRunsThePostingProcedureOrRetestsWhileTheLabelIsRed()
+    Public Sub PostAndAutoPostRunThePostingProcedureOrRetestWhileTheLabelIsRed()
         Execute("INSERT INTO AcCSMPOSUpload (DocumentNo, DocumentDate, Counter, Amount, NetAmount, IsSync) VALUES ('POST01', '2026-12-01 10:00:00.000', 'C01', 9.5, 9.5, 'N')")
         _ui.Raise("btnPOST")
         Assert.Contains(Log(), Function(l) l.StartsWith("Posting on Time : "))
         Assert.Equal(9.5D, CDec(_db.Scalar("Select NetAmount From AcCsm Where DocumentNo = 'POST01'")))
         Assert.Equal("Y", _db.Scalar("Select IsSync From AcCSMPOSUpload Where DocumentNo = 'POST01'"))
 
+        Dim postings = Function() Log().Where(Function(l) l.StartsWith("Posting on Time")).Count()
+        Dim posted = postings()
+        _ui.OnUi(Function()
+                     _ui.Item(Of NumericUpDown)("txtInterval").Value = 2
+                     _ui.Item(Of CheckBox)("chkAutoStart").Checked = False
+                     _ui.Item(Of CheckBox)("chkAutoStart").Checked = True
+                     Return True
+                 End Function)
+        Assert.True(_ui.OnUi(Function() _ui.Item(Of Timer)("TimerAuto").Enabled))
+        Assert.Equal(120000, _ui.OnUi(Function() _ui.Item(Of Timer)("TimerAuto").Interval))
+        _ui.Raise("TimerAuto", "OnTick")
+        Assert.Equal(posted + 1, postings())
+        Assert.StartsWith("Next Run : ", Text("lblNextRun"))
+
         _ui.OnUi(Function()
                      _ui.Item(Of Label)("lblConnDb").ForeColor = Color.Red
                      Return True
                  End Function)
-        Dim postings = Log().Where(Function(l) l.StartsWith("Posting on Time")).Count()
         _ui.Raise("btnPOST")
-        Assert.Equal(postings, Log().Where(Function(l) l.StartsWith("Posting on Time")).Count())
+        Assert.Equal(posted + 1, postings())
         Assert.Equal(Color.Green, LabelColor())
     End Sub
 
@@ -239,11 +252,16 @@ Public Class ZalleNoDatabaseTests
     End Sub
 
     <Fact>
-    Public Sub BoostTokenButtonStoresANewTokenOrShowsTheRefusal()
+    Public Sub BoostTokenButtonAndTimerStoreANewTokenOrShowTheRefusal()
         Dim before = Text("txtBoostApiToken")
         Assert.Empty(_ui.Raise("btnBoostRefreshToken"))
         Dim after = Text("txtBoostApiToken")
         Assert.NotEqual(before, after)
+        Assert.Equal(after, _db.Scalar("Select BoostAPIToken From AcBoostSetting"))
+
+        _ui.Raise("TimerBoostRefreshToken", "OnTick")
+        Assert.NotEqual(after, Text("txtBoostApiToken"))
+        after = Text("txtBoostApiToken")
         Assert.Equal(after, _db.Scalar("Select BoostAPIToken From AcBoostSetting"))
 
         Execute("Update AcBoostSetting Set BoostApiKey = 'WRONG'")

@@ -29,7 +29,7 @@ Public Class ZalleNoWindowTests
     End Sub
 
     <Fact>
-    Public Sub CloseSavesPostingSettingsAndHides()
+    Public Sub CloseHidesAndSavesPostingSettingsTheTrayShowsItAgain()
         SetOnUi(Sub()
                     _ui.Item(Of ToolStripMenuItem)("ShowToolStripMenuItem").PerformClick()
                     _ui.Item(Of CheckBox)("chkAutoStart").Checked = False
@@ -40,6 +40,11 @@ Public Class ZalleNoWindowTests
         Assert.False(CBool(Setting("AutoPost")))
         Assert.Equal(25.0, CDbl(Setting("PostInterval")))
         Assert.False(_ui.OnUi(Function() _ui.Form.Visible))
+
+        _ui.Raise("nfiServer", "OnDoubleClick")
+        Assert.True(_ui.OnUi(Function() _ui.Form.Visible))
+        _ui.Raise("btnShowConnection")
+        Assert.True(_ui.OnUi(Function() _ui.Item(Of Panel)("plConnection").Visible))
     End Sub
 
     <Fact>
