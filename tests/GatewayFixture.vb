@@ -33,16 +33,25 @@ Public Class GatewayFixture
                                                     End SyncLock
                                                 End Sub
         _process.BeginOutputReadLine()
+        WaitUntilAnswering(7500)
+    End Sub
+
+    ''' <summary>Whether something listens on 127.0.0.1 at the port.</summary>
+    Public Shared Function Answers(port As Integer) As Boolean
+        Try
+            Using client As New TcpClient("127.0.0.1", port)
+            End Using
+            Return True
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
+
+    Public Shared Sub WaitUntilAnswering(port As Integer)
         Dim sw = Stopwatch.StartNew()
-        Do
-            Try
-                Using client As New TcpClient("127.0.0.1", 7500)
-                End Using
-                Exit Do
-            Catch ex As SocketException When sw.ElapsedMilliseconds < 20000
-                Threading.Thread.Sleep(100)
-            End Try
-        Loop
+        While Not Answers(port) AndAlso sw.ElapsedMilliseconds < 30000
+            Threading.Thread.Sleep(100)
+        End While
     End Sub
 
     Public Sub [Stop]() Implements IDisposable.Dispose

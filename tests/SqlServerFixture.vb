@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Net.Sockets
 
 ''' <summary>
 ''' Starts the SQL Server stand-in (stubs/SqlServer) on port 14331 with a new SampleData database
@@ -20,16 +19,7 @@ Public Class SqlServerFixture
             Path.Combine(folder, "SampleData.db"), Path.Combine(root, "004_ZalleNo", "src", "Database", "BackOffice.sql"), Path.Combine(root, "stubs", "SqlServer", "SampleData.sql")))
         info.UseShellExecute = False
         _process = Process.Start(info)
-        Dim sw = Stopwatch.StartNew()
-        Do
-            Try
-                Using client As New TcpClient("127.0.0.1", 14331)
-                End Using
-                Exit Do
-            Catch ex As SocketException When sw.ElapsedMilliseconds < 30000
-                Threading.Thread.Sleep(100)
-            End Try
-        Loop
+        GatewayFixture.WaitUntilAnswering(14331)
     End Sub
 
     Public Function Query(sql As String) As DataTable

@@ -1,18 +1,7 @@
-Imports System.Net.Sockets
 Imports RemObjects.SDK
 Imports ZalleNo.SmartPosSocketLibrary
 
 Public Class ZalleNoRemoteServiceTests
-
-    Private Shared Function Answers(port As Integer) As Boolean
-        Try
-            Using client As New TcpClient("127.0.0.1", port)
-            End Using
-            Return True
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
 
     <Fact>
     Public Sub PosClientGetsVersionsAndLicenceTypeUntilTheFormCloses()
@@ -22,7 +11,7 @@ Public Class ZalleNoRemoteServiceTests
             Assert.Equal("2018.3 Build 0000", service.ClientSocketCompatibleVersion())
             Assert.Equal("Evaluation", service.LicenseType())
         End Using
-        Assert.False(Answers(8099))
+        Assert.False(GatewayFixture.Answers(8099))
     End Sub
 
 End Class
