@@ -177,7 +177,8 @@ Public Class ZalleNoDatabaseTests
     End Sub
 
     ''' <summary>An import file pair in the export's format: table.xml and its tableCol.xml.</summary>
-    Private Shared Sub WriteImport(name As String, typed As DataTable, rows As IEnumerable(Of Dictionary(Of String, String)))
+    Private Sub WriteImport(name As String, databaseTable As String, rows As IEnumerable(Of Dictionary(Of String, String)))
+        Dim typed = _db.Query("Select * From " & databaseTable & " Where 1 = 0")
         Dim table As New DataTable(name)
         For Each column As DataColumn In typed.Columns
             table.Columns.Add(column.ColumnName)
@@ -215,14 +216,13 @@ Public Class ZalleNoDatabaseTests
             Assert.Contains(line, Log())
         Next
 
-        Dim typed As New ZalleNo.ServerDB()
-        WriteImport("AcSM", typed.AcSm, {Row("Code", "SM01", "Name", "Renamed"), Row("Code", "SM02", "Name", "Sales Two", "Commission", "3")})
+        WriteImport("AcSM", "AcSM", {Row("Code", "SM01", "Name", "Renamed"), Row("Code", "SM02", "Name", "Sales Two", "Commission", "3")})
         Execute("INSERT INTO AcCshInOut (DocumentNo, Amount) VALUES ('CIO01', 1)")
-        WriteImport("AcCshinOut", typed.AcCshInOut, {Row("DocumentNo", "CIO01", "Amount", "5")})
-        WriteImport("AcCshcnt", typed.AcCshCnt, {Row("DocumentNo", "CNT01", "CountTotal", "150")})
-        WriteImport("AcCSM", typed.AcCSMPOSUpload, {Row("DocumentNo", "IMP01", "NetAmount", "12")})
+        WriteImport("AcCshinOut", "AcCshInOut", {Row("DocumentNo", "CIO01", "Amount", "5")})
+        WriteImport("AcCshcnt", "AcCshCnt", {Row("DocumentNo", "CNT01", "CountTotal", "150")})
+        WriteImport("AcCSM", "AcCSMPOSUpload", {Row("DocumentNo", "IMP01", "NetAmount", "12", "Tax1AcGstTaxCode", "SR")})
         Execute("INSERT INTO AcCSDPOSUpload (DocumentNo, ItemNo, StockID) VALUES ('IMP01', 1, 'OLD')")
-        WriteImport("AcCSD", typed.AcCSDPOSUpload, {Row("DocumentNo", "IMP01", "ItemNo", "1", "StockID", "ST001", "RecNo", "1", "fGSTRate", "6"), Row("DocumentNo", "IMP01", "ItemNo", "2", "StockID", "ST001", "RecNo", "2", "fGSTRate", "6")})
+        WriteImport("AcCSD", "AcCSDPOSUpload", {Row("DocumentNo", "IMP01", "ItemNo", "1", "StockID", "ST001", "RecNo", "1", "fGSTRate", "6"), Row("DocumentNo", "IMP01", "ItemNo", "2", "StockID", "ST001", "RecNo", "2", "fGSTRate", "6")})
 
         Assert.Equal({"Import Data Succeeded."}, _ui.Raise("bnImport"))
         Assert.DoesNotContain(Log(), Function(l) l.StartsWith("Error Update"))

@@ -88,10 +88,6 @@ Namespace ServerDBTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT DocumentNo, ItemNo, StockID, Qty, Cost, Price, Discount, Notes, CreateBy, CreateDate, EditBy, EditDate, BarCode, UOM, UomQty, StkPoint1, StkPoint2, StkPoint3, StkPointMethod, IsWeight, IsPwp, MixID, IsSent, IsStkQty, IsFreeOne, FOC, MinPriceLogin, RecNo, ItemAmount, ItemTotal, NegativeQtyLogin, DiscPercent, DiscountLogin, StkPoint4, StkPoints, StkPointAmt, IsWeightItem, MinimumPrice, PromoPrice, StkDiscQty, StkDiscount, PwpPrice, PwpAmount, DiscountPromo, DiscountQtyDisc, DiscountMixMatch, DiscountPWP, MixNoOfItem, MixDiscount, DiscountUser, FreeOneQty, StkGroupPoints, StkGroupPointAmount, TaxPerc, SMCode, fGSTAmt, GSTRateD, sIsGSTCom, GstPrice, sIsGST, PriceWGST, PriceWOGST, DiscWGST, DiscWOGST, ItemTotalWGST, GSTComAmt, GSTAccD, GSTDeptD, IsGstTaxExc, AcGstTaxCode, PriceInput, IsTradeIn FROM dbo.AcCSDPOSUpload"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "DELETE FROM dbo.AcCSDPOSUpload WHERE ([DocumentNo] = @Original_DocumentNo AND [ItemNo] = @ItemNo)"

@@ -88,10 +88,6 @@ Namespace ServerDBTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
-            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT DocumentNo, CardID, DocumentDate, SalesPerson, Area, ShipVia, ShipAttention, ShipAddress1, ShipAddress2, ShipAddress3, ShipAddress4, ShipTel1, ShipTel2, Amount, Discount, Tax, Remark, CreateBy, CreateDate, EditBy, EditDate, Counter, IsSync, Terminal, Cash, Cashier, TotalQty, Change, DocumentTime, Card, Other, CardNo, BankCharges, ApprovalCode, CardType, CardAccount, TableNo, Tax1, BankChargesType, Point1, Point2, Point3, PointMethod, Points, PointAmount, AllowPoint, UploadDate, PointExcludeDiscount, SupervisorLogin, Void, IsVoidSync, TermID, JobNo, DeleteLogin, Point4, VoidLogin, DiscountLogin, ItemDiscount, NetAmount, PointCollect, Status, Pax, Type, CentBalance, fGSTAmt, fGSTRate, GSTAcc, NonGSTAcc, GSTDept, IsGSTReg, fGSTAmtExc, Tax1fGSTAmt, Tax1WGST, Tax1WOGST, fGSTAmtDep, IsTax1CompoundTax, Tax1AcGstTaxCode, IsGSTFullTaxInv, IsInv FROM dbo.AcCSMPOSUpload"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "DELETE FROM dbo.AcCSMPOSUpload WHERE ([DocumentNo] = @Original_DocumentNo)"

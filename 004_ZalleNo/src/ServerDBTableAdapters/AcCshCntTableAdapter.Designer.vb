@@ -2,23 +2,24 @@ Option Strict Off
 Option Explicit On
 
 Namespace ServerDBTableAdapters
-
+    
     ''' <summary>
     ''' Cash counts (AcCshCnt): Insert and the delete of a document before it is imported again.
     ''' </summary>
     Partial Public Class AcCshCntTableAdapter
         Inherits Global.System.ComponentModel.Component
-
-
+        
         Private _connection As Global.System.Data.SqlClient.SqlConnection
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
         Private _clearBeforeFill As Boolean
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub New()
             MyBase.New
             Me.ClearBeforeFill = true
         End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
@@ -39,6 +40,7 @@ Namespace ServerDBTableAdapters
                 Loop
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
@@ -49,6 +51,7 @@ Namespace ServerDBTableAdapters
                 Return Me._commandCollection
             End Get
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ClearBeforeFill() As Boolean
@@ -59,12 +62,14 @@ Namespace ServerDBTableAdapters
                 Me._clearBeforeFill = value
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
             Me._connection.ConnectionString = My.MySettings.Default._651027ConnectionString
         End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitCommandCollection()
@@ -140,15 +145,27 @@ Namespace ServerDBTableAdapters
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DocumentNo", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DocumentNo", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
-
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overloads Overridable Function Insert(ByVal DocumentNo As String, ByVal DocumentTime As Date, ByVal CashierId As String, ByVal Terminal As String, ByVal DocumentDate As Date, ByVal Qty100 As Integer, ByVal Qty50 As Integer, ByVal Qty10 As Integer, ByVal Qty5 As Integer, ByVal Qty2 As Integer, ByVal Qty1 As Integer, ByVal Qty05 As Integer, ByVal Qty02 As Integer, ByVal Qty01 As Integer, ByVal Qty005 As Integer, ByVal Qty001 As Integer, ByVal Amt100 As Decimal, ByVal Amt50 As Decimal, ByVal Amt10 As Decimal, ByVal Amt5 As Decimal, ByVal Amt2 As Decimal, ByVal Amt1 As Decimal, ByVal Amt05 As Decimal, ByVal Amt02 As Decimal, ByVal Amt01 As Decimal, ByVal Amt005 As Decimal, ByVal Amt001 As Decimal, ByVal CountTotal As Decimal, ByVal OpeningAmt As Decimal, ByVal CashIn As Decimal, ByVal CashOut As Decimal, ByVal TotalSales As Decimal, ByVal Balance As Decimal, ByVal Amt20 As Decimal, ByVal Qty20 As Integer, ByVal CashDeposit As Decimal, ByVal CardDeposit As Decimal, ByVal CardReceived As Decimal, ByVal OtherDeposit As Decimal, ByVal OtherReceived As Decimal, ByVal SumCash As Decimal, ByVal SumOther As Decimal, ByVal CashReceived As Decimal, ByVal StartDateTime As Date, ByVal EndDateTime As Date, ByVal BankChargesCash As Decimal, ByVal Counter As String, ByVal AmtVoucher As Decimal, ByVal AmtCoupon As Decimal, ByVal AmtCardMaster As Decimal, ByVal AmtCardVisa As Decimal, ByVal AmtCardOther As Decimal, ByVal TotalVoucher As Decimal, ByVal TotalCoupon As Decimal, ByVal TotalCardVisa As Decimal, ByVal TotalCardMaster As Decimal, ByVal TotalCardOther As Decimal, ByVal Type As String, ByVal IsClosed As String, ByVal IsVoid As String, ByVal DefaultType As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(0)
-            command.Parameters(0).Value = If(DocumentNo Is Nothing, CType(Global.System.DBNull.Value, Object), DocumentNo)
+            If (DocumentNo Is Nothing) Then
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(0).Value = CType(DocumentNo,String)
+            End If
             command.Parameters(1).Value = CType(DocumentTime,Date)
-            command.Parameters(2).Value = If(CashierId Is Nothing, CType(Global.System.DBNull.Value, Object), CashierId)
-            command.Parameters(3).Value = If(Terminal Is Nothing, CType(Global.System.DBNull.Value, Object), Terminal)
+            If (CashierId Is Nothing) Then
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(2).Value = CType(CashierId,String)
+            End If
+            If (Terminal Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(Terminal,String)
+            End If
             command.Parameters(4).Value = CType(DocumentDate,Date)
             command.Parameters(5).Value = CType(Qty100,Integer)
             command.Parameters(6).Value = CType(Qty50,Integer)
@@ -191,7 +208,11 @@ Namespace ServerDBTableAdapters
             command.Parameters(43).Value = CType(StartDateTime,Date)
             command.Parameters(44).Value = CType(EndDateTime,Date)
             command.Parameters(45).Value = CType(BankChargesCash,Decimal)
-            command.Parameters(46).Value = If(Counter Is Nothing, CType(Global.System.DBNull.Value, Object), Counter)
+            If (Counter Is Nothing) Then
+                command.Parameters(46).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(46).Value = CType(Counter,String)
+            End If
             command.Parameters(47).Value = CType(AmtVoucher,Decimal)
             command.Parameters(48).Value = CType(AmtCoupon,Decimal)
             command.Parameters(49).Value = CType(AmtCardMaster,Decimal)
@@ -202,10 +223,26 @@ Namespace ServerDBTableAdapters
             command.Parameters(54).Value = CType(TotalCardVisa,Decimal)
             command.Parameters(55).Value = CType(TotalCardMaster,Decimal)
             command.Parameters(56).Value = CType(TotalCardOther,Decimal)
-            command.Parameters(57).Value = If(Type Is Nothing, CType(Global.System.DBNull.Value, Object), Type)
-            command.Parameters(58).Value = If(IsClosed Is Nothing, CType(Global.System.DBNull.Value, Object), IsClosed)
-            command.Parameters(59).Value = If(IsVoid Is Nothing, CType(Global.System.DBNull.Value, Object), IsVoid)
-            command.Parameters(60).Value = If(DefaultType Is Nothing, CType(Global.System.DBNull.Value, Object), DefaultType)
+            If (Type Is Nothing) Then
+                command.Parameters(57).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(57).Value = CType(Type,String)
+            End If
+            If (IsClosed Is Nothing) Then
+                command.Parameters(58).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(58).Value = CType(IsClosed,String)
+            End If
+            If (IsVoid Is Nothing) Then
+                command.Parameters(59).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(59).Value = CType(IsVoid,String)
+            End If
+            If (DefaultType Is Nothing) Then
+                command.Parameters(60).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(60).Value = CType(DefaultType,String)
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                     <> Global.System.Data.ConnectionState.Open) Then
@@ -219,7 +256,7 @@ Namespace ServerDBTableAdapters
                 End If
             End Try
         End Function
-
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overloads Overridable Function DeleteRecord(ByVal Original_DocumentNo As String) As Integer
@@ -239,5 +276,5 @@ Namespace ServerDBTableAdapters
             End Try
         End Function
     End Class
-
+    
 End Namespace

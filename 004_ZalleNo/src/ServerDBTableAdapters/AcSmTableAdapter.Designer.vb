@@ -2,23 +2,24 @@ Option Strict Off
 Option Explicit On
 
 Namespace ServerDBTableAdapters
-
+    
     ''' <summary>
     ''' Salespersons (AcSM): Insert and the count of rows with a code.
     ''' </summary>
     Partial Public Class AcSmTableAdapter
         Inherits Global.System.ComponentModel.Component
-
-
+        
         Private _connection As Global.System.Data.SqlClient.SqlConnection
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
         Private _clearBeforeFill As Boolean
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub New()
             MyBase.New
             Me.ClearBeforeFill = true
         End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
@@ -39,6 +40,7 @@ Namespace ServerDBTableAdapters
                 Loop
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
@@ -49,6 +51,7 @@ Namespace ServerDBTableAdapters
                 Return Me._commandCollection
             End Get
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ClearBeforeFill() As Boolean
@@ -59,12 +62,14 @@ Namespace ServerDBTableAdapters
                 Me._clearBeforeFill = value
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
             Me._connection.ConnectionString = My.MySettings.Default._651027ConnectionString
         End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitCommandCollection()
@@ -87,19 +92,39 @@ Namespace ServerDBTableAdapters
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Code", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Code", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
-
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overloads Overridable Function Insert(ByVal Code As String, ByVal Name As String, ByVal Commission As Decimal, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal IsNew As String) As Integer
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(0)
-            command.Parameters(0).Value = If(Code Is Nothing, CType(Global.System.DBNull.Value, Object), Code)
-            command.Parameters(1).Value = If(Name Is Nothing, CType(Global.System.DBNull.Value, Object), Name)
+            If (Code Is Nothing) Then
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(0).Value = CType(Code,String)
+            End If
+            If (Name Is Nothing) Then
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(1).Value = CType(Name,String)
+            End If
             command.Parameters(2).Value = CType(Commission,Decimal)
-            command.Parameters(3).Value = If(CreateBy Is Nothing, CType(Global.System.DBNull.Value, Object), CreateBy)
+            If (CreateBy Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(CreateBy,String)
+            End If
             command.Parameters(4).Value = CType(CreateDate,Date)
-            command.Parameters(5).Value = If(EditBy Is Nothing, CType(Global.System.DBNull.Value, Object), EditBy)
+            If (EditBy Is Nothing) Then
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(5).Value = CType(EditBy,String)
+            End If
             command.Parameters(6).Value = CType(EditDate,Date)
-            command.Parameters(7).Value = If(IsNew Is Nothing, CType(Global.System.DBNull.Value, Object), IsNew)
+            If (IsNew Is Nothing) Then
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(7).Value = CType(IsNew,String)
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                     <> Global.System.Data.ConnectionState.Open) Then
@@ -113,7 +138,7 @@ Namespace ServerDBTableAdapters
                 End If
             End Try
         End Function
-
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overloads Overridable Function NoOfRec(ByVal Code As String) As Integer
@@ -133,5 +158,5 @@ Namespace ServerDBTableAdapters
             End Try
         End Function
     End Class
-
+    
 End Namespace
