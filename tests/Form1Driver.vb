@@ -76,7 +76,7 @@ Public Class Form1Driver
         Dim sw = Stopwatch.StartNew()
         While Not running.IsCompleted AndAlso sw.ElapsedMilliseconds < 60000
             Form.Invoke(New MethodInvoker(Sub()
-                                              For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form AndAlso f.Modal).ToList()
+                                              For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form AndAlso f.Modal AndAlso Not f.IsDisposed).ToList()
                                                   Dim text = dialog.GetType().GetField("msgbox_text", Flags)
                                                   If text IsNot Nothing Then messages.Add(CStr(text.GetValue(dialog)))
                                                   Captions.Add(dialog.Text)

@@ -42,7 +42,40 @@ Public Class SqlServerFixture
 
 End Class
 
+''' <summary>
+''' Starts the domain sign-in stand-in (stubs/Kerberos/realm.sh, its KDC on port 8801) for the SQL
+''' Server stand-in's port 14331, and points this process's Kerberos at it, as a signed-in user.
+''' </summary>
+Public Class KerberosFixture
+    Implements IDisposable
+
+    Private ReadOnly _folder As String = Path.Combine(Path.GetTempPath(), "realm-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        For Each variable In Realm("start", "14331", "8801").Trim().Substring("export ".Length).Split(" "c)
+            Dim pair = variable.Split({"="c}, 2)
+            Environment.SetEnvironmentVariable(pair(0), pair(1))
+        Next
+    End Sub
+
+    Private Function Realm(command As String, ParamArray ports As String()) As String
+        Dim info As New ProcessStartInfo("bash", String.Join(" ", {Path.Combine(GatewayFixture.RepoRoot, "stubs", "Kerberos", "realm.sh"), command, _folder}.Concat(ports)))
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Using started = Process.Start(info)
+            Dim output = started.StandardOutput.ReadToEnd()
+            started.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Realm("stop")
+    End Sub
+
+End Class
+
 <CollectionDefinition("BackOffice")>
 Public Class BackOfficeCollection
-    Implements ICollectionFixture(Of SqlServerFixture), ICollectionFixture(Of GatewayFixture)
+    Implements ICollectionFixture(Of SqlServerFixture), ICollectionFixture(Of GatewayFixture), ICollectionFixture(Of KerberosFixture)
 End Class

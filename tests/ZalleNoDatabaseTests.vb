@@ -237,12 +237,25 @@ Public Class ZalleNoDatabaseTests
     End Sub
 
     <Fact>
-    Public Sub DatabaseLookupStopsAtIntegratedSecurity()
-        Dim database = Text("txtDbName")
-        _ui.Raise("btnLookup")
-        Assert.IsType(Of SqlException)(_ui.LastError)
-        Assert.Contains("Kerberos", _ui.LastError.Message)
-        Assert.Equal(database, Text("txtDbName"))
+    Public Sub DatabaseLookupListsTheDatabasesAndPutsTheChosenOneInTheBox()
+        Dim grid = Function(dialog As Form) CType(dialog.GetType().GetProperty("grdLookup", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), DataGridView)
+        Dim listed As New List(Of String)
+        SetText("txtDbName", "Other")
+        _ui.Raise("btnLookup", answer:=Sub(dialog) listed.AddRange(grid(dialog).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Databases").Value))))
+        Assert.Equal({"SampleData"}, listed)
+        Assert.Equal("Other", Text("txtDbName"))
+        _ui.Raise("btnLookup", answer:=Sub(dialog) CType(dialog.GetType().GetProperty("btnOK", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Button).PerformClick())
+        Assert.Equal("SampleData", Text("txtDbName"))
+        SetText("txtDbName", "Other")
+        ' Mono's DataGridView reads its handle after the handler has closed the dialog; a real
+        ' double-click's message loop reports that exception and goes on, as this does.
+        _ui.Raise("btnLookup", answer:=Sub(dialog)
+                                           Try
+                                               GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid(dialog), {EventArgs.Empty})
+                                           Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
+                                           End Try
+                                       End Sub)
+        Assert.Equal("SampleData", Text("txtDbName"))
     End Sub
 
     <Fact>

@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server, the back office database ZalleNo reaches through SqlClient. Not the
-' real server: a TDS listener on 127.0.0.1 that logs in one SQL login, serves one database held in
-' a SQLite file, and hands the SQL of batches and sp_executesql calls to SQLite
-' (Microsoft.Data.Sqlite) after the few rewrites the project's SQL needs (Engine.vb).
+' real server: a TDS listener on 127.0.0.1 that logs in one SQL login or a Windows login (integrated
+' security, its SSPI token taken as given), serves one database held in a SQLite file, and hands
+' the SQL of batches and sp_executesql calls to SQLite (Microsoft.Data.Sqlite) after the few
+' rewrites the project's SQL needs (Engine.vb).
 ' Usage: dotnet SqlServer.dll PORT USER PASSWORD DATABASE_FILE [SCRIPT.sql ...]
 ' The database's name is the file's name without extension; the scripts build it when the file
 ' does not exist yet.
@@ -98,12 +99,14 @@ Module Program
         Dim passwordOffset = BitConverter.ToUInt16(message, 44), passwordLength = BitConverter.ToUInt16(message, 46)
         Dim passwordBytes = message.Skip(passwordOffset).Take(passwordLength * 2).Select(Function(b) CByte((((b Xor &HA5) And &HF) << 4) Or ((b Xor &HA5) >> 4))).ToArray()
         Dim requestedDatabase = field(68)
-        If userName <> User OrElse Encoding.Unicode.GetString(passwordBytes) <> Password Then
+        ' Integrated security (fIntSecurity) with an SSPI token is a Windows login: no SQL login to check.
+        Dim windowsLogin = (message(25) And &H80) <> 0 AndAlso BitConverter.ToUInt16(message, 80) > 0
+        If Not windowsLogin AndAlso (userName <> User OrElse Encoding.Unicode.GetString(passwordBytes) <> Password) Then
             reply.WriteError(18456, "Login failed for user '" & userName & "'.", 14)
             reply.WriteDone(&HFD, 2, 0)
             Return Nothing
         End If
-        If requestedDatabase <> "" AndAlso Not requestedDatabase.Equals(Database.Name, StringComparison.OrdinalIgnoreCase) Then
+        If requestedDatabase <> "" AndAlso Not requestedDatabase.Equals(Database.Name, StringComparison.OrdinalIgnoreCase) AndAlso Not requestedDatabase.Equals("master", StringComparison.OrdinalIgnoreCase) Then
             reply.WriteError(4060, "Cannot open database """ & requestedDatabase & """ requested by the login. The login failed.", 11)
             reply.WriteDone(&HFD, 2, 0)
             Return Nothing
