@@ -24,15 +24,20 @@ Public Class Form1Driver
     End Sub
 
     ''' <param name="settings">
-    ''' My.Settings values to use. Hosted by the test runner the program has no entry assembly, so
-    ''' Mono's settings provider finds no .exe.config and keeps the designer defaults; the values
-    ''' its ZalleNo.exe.config would hold are given here instead.
+    ''' My.Settings values to use in place of those of the program's ZalleNo.exe.config.
     ''' </param>
     Protected Sub New(settings As Dictionary(Of String, Object))
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        Dim mySettings = GetType(ZalleNo.SmartUpdaterInfo).Assembly.GetType("ZalleNo.My.MySettings")
+        Dim current = CType(mySettings.GetProperty("Default", BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        ' Hosted by the test runner the program has no entry assembly, so Mono's settings provider
+        ' takes System.dll.config for the program's config; it reads and saves against the
+        ' program's own ZalleNo.exe.config instead, as when the program runs.
+        Dim provider = current.Providers.Cast(Of Configuration.SettingsProvider)().Single()
+        Dim impl = provider.GetType().GetField("impl", Flags).GetValue(provider)
+        impl.GetType().GetMethod("CreateExeMap", Flags).Invoke(impl, Nothing)
+        CType(impl.GetType().GetField("exeMapCurrent", Flags).GetValue(impl), Configuration.ExeConfigurationFileMap).ExeConfigFilename = Path.GetFullPath("ZalleNo.exe.config")
         If settings IsNot Nothing Then
-            Dim mySettings = GetType(ZalleNo.SmartUpdaterInfo).Assembly.GetType("ZalleNo.My.MySettings")
-            Dim current = CType(mySettings.GetProperty("Default", BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing), Configuration.ApplicationSettingsBase)
             For Each setting In settings
                 current(setting.Key) = setting.Value
             Next
@@ -64,7 +69,7 @@ Public Class Form1Driver
 
     ''' <summary>
     ''' Raises a control's or component's event (OnClick, OnValidating, OnTick, …) on the UI thread and answers each modal
-    ''' dialog it opens: answer (when given) acts on the dialog, then it is closed. Returns the
+    ''' dialog it opens: answer (when given) acts on the dialog and closes it, else it is closed. Returns the
     ''' messages of the message boxes.
     ''' </summary>
     Public Function Raise(controlName As String, Optional handler As String = "OnClick", Optional args As EventArgs = Nothing, Optional answer As Action(Of Form) = Nothing) As List(Of String)
@@ -80,8 +85,11 @@ Public Class Form1Driver
                                                   Dim text = dialog.GetType().GetField("msgbox_text", Flags)
                                                   If text IsNot Nothing Then messages.Add(CStr(text.GetValue(dialog)))
                                                   Captions.Add(dialog.Text)
-                                                  If answer IsNot Nothing Then answer(dialog)
-                                                  If dialog.Visible Then dialog.Close()
+                                                  If answer IsNot Nothing Then
+                                                      answer(dialog)
+                                                  ElseIf dialog.Visible Then
+                                                      dialog.Close()
+                                                  End If
                                               Next
                                           End Sub))
             Thread.Sleep(100)

@@ -49,7 +49,8 @@ End Class
 Public Class KerberosFixture
     Implements IDisposable
 
-    Private ReadOnly _folder As String = Path.Combine(Path.GetTempPath(), "realm-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>One folder, so that a start after an interrupted run stops that run's KDC.</summary>
+    Private ReadOnly _folder As String = Path.Combine(Path.GetTempPath(), "realm-tests")
 
     Public Sub New()
         For Each variable In Realm("start", "14331", "8801").Trim().Substring("export ".Length).Split(" "c)

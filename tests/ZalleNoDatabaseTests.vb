@@ -196,7 +196,7 @@ Public Class ZalleNoDatabaseTests
             Next
             table.Rows.Add(record)
         Next
-        Dim folder = "C:\SmartAcc\SmartBizSQL\SmartData\Import\"
+        Dim folder = "C:\EldeNix\SmartBizSQL\SmartData\Import\"
         File.WriteAllText(folder & name & "Col.xml", String.Join("|", table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName)))
         table.WriteXml(folder & name & ".xml")
     End Sub
@@ -209,7 +209,7 @@ Public Class ZalleNoDatabaseTests
     Public Sub ImportReadsThePosFiles()
         Dim names = {"AcSM", "AcCshinOut", "AcCshcnt", "AcCSM", "AcCSD"}
         For Each name In names
-            File.Delete("C:\SmartAcc\SmartBizSQL\SmartData\Import\" & name & ".xml")
+            File.Delete("C:\EldeNix\SmartBizSQL\SmartData\Import\" & name & ".xml")
         Next
         Assert.Equal({"Import Data Succeeded."}, _ui.Raise("bnImport"))
         For Each line In {"Salesperson File Not Found...", "Cash In Out File Not Found...", "Cash Sales File Not Found...", "Cash Sales Detail File Not Found..."}
@@ -241,20 +241,16 @@ Public Class ZalleNoDatabaseTests
         Dim grid = Function(dialog As Form) CType(dialog.GetType().GetProperty("grdLookup", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), DataGridView)
         Dim listed As New List(Of String)
         SetText("txtDbName", "Other")
-        _ui.Raise("btnLookup", answer:=Sub(dialog) listed.AddRange(grid(dialog).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Databases").Value))))
+        _ui.Raise("btnLookup", answer:=Sub(dialog)
+                                           listed.AddRange(grid(dialog).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Databases").Value)))
+                                           dialog.Close()
+                                       End Sub)
         Assert.Equal({"SampleData"}, listed)
         Assert.Equal("Other", Text("txtDbName"))
         _ui.Raise("btnLookup", answer:=Sub(dialog) CType(dialog.GetType().GetProperty("btnOK", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Button).PerformClick())
         Assert.Equal("SampleData", Text("txtDbName"))
         SetText("txtDbName", "Other")
-        ' Mono's DataGridView reads its handle after the handler has closed the dialog; a real
-        ' double-click's message loop reports that exception and goes on, as this does.
-        _ui.Raise("btnLookup", answer:=Sub(dialog)
-                                           Try
-                                               GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid(dialog), {EventArgs.Empty})
-                                           Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
-                                           End Try
-                                       End Sub)
+        _ui.Raise("btnLookup", answer:=Sub(dialog) GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid(dialog), {EventArgs.Empty}))
         Assert.Equal("SampleData", Text("txtDbName"))
     End Sub
 

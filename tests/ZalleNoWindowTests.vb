@@ -37,6 +37,7 @@ Public Class ZalleNoWindowTests
                 End Sub)
         Assert.True(_ui.OnUi(Function() _ui.Form.Visible))
         _ui.Raise("btnClose")
+        CType(GetType(ZalleNo.SmartUpdaterInfo).Assembly.GetType("ZalleNo.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase).Reload()
         Assert.False(CBool(Setting("AutoPost")))
         Assert.Equal(25.0, CDbl(Setting("PostInterval")))
         Assert.False(_ui.OnUi(Function() _ui.Form.Visible))

@@ -35,14 +35,14 @@ Partial Public Class Form1
 
             ' And evaluates both checks. If either the data file or the column file is missing,
             ' nothing is imported and the method returns after one log line.
-            If Not (IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcSM.xml") And _
-                    IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcSMCol.xml")) Then
+            If Not (IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcSM.xml") And _
+                    IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcSMCol.xml")) Then
                 lstLog.Items.Add("Salesperson File Not Found...")
                 Exit Sub
             End If
 
-            MyReader = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcSM.xml")
-            MySchema = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcSMCol.xml")
+            MyReader = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcSM.xml")
+            MySchema = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcSMCol.xml")
             sc = ""
             ' Only the first line of the column file is read, so every column name must be on that
             ' line. If the file is empty, ReadLine returns Nothing and this call throws into the
@@ -139,14 +139,14 @@ Partial Public Class Form1
             intCount = 0
 
             ' Both the data file and the column file must exist, or this import is skipped.
-            If Not (IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshinOut.xml") And _
-                    IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshinOutCol.xml")) Then
+            If Not (IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshinOut.xml") And _
+                    IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshinOutCol.xml")) Then
                 lstLog.Items.Add("Cash In Out File Not Found...")
                 Exit Sub
             End If
 
-            MyReader = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshinOut.xml")
-            MySchema = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshinOutCol.xml")
+            MyReader = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshinOut.xml")
+            MySchema = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshinOutCol.xml")
             sc = ""
             sc = MySchema.ReadLine.ToString
             MyTable.Dispose()
@@ -233,14 +233,14 @@ Partial Public Class Form1
 
             ' Both AcCshcnt.xml and AcCshcntCol.xml are required. The log text here reads "Cash In
             ' Out", so this message alone does not tell the two imports apart.
-            If Not (IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshcnt.xml") And _
-                    IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshcntCol.xml")) Then
+            If Not (IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshcnt.xml") And _
+                    IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshcntCol.xml")) Then
                 lstLog.Items.Add("Cash In Out File Not Found...")
                 Exit Sub
             End If
 
-            MyReader = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshcnt.xml")
-            MySchema = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCshcntCol.xml")
+            MyReader = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshcnt.xml")
+            MySchema = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCshcntCol.xml")
             sc = ""
             sc = MySchema.ReadLine.ToString
             MyTable.Dispose()
@@ -369,14 +369,14 @@ Partial Public Class Form1
             s = ""
             intCount = 0
 
-            If Not (IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSM.xml") And _
-                    IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSMCol.xml")) Then
+            If Not (IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSM.xml") And _
+                    IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSMCol.xml")) Then
                 lstLog.Items.Add("Cash Sales File Not Found...")
                 Exit Sub
             End If
 
-            MyReader = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSM.xml")
-            MySchema = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSMCol.xml")
+            MyReader = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSM.xml")
+            MySchema = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSMCol.xml")
             sc = ""
             sc = MySchema.ReadLine.ToString
             MyTable.Dispose()

@@ -45,15 +45,15 @@ Partial Public Class Form1
             bFileExist = False
             ' Both files are required. AcCSDCol.xml supplies the column names and AcCSD.xml
             ' supplies the rows.
-            If StdFunc.IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSD.xml") = True And StdFunc.IsFileExist("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSDCol.xml") = True Then bFileExist = True
+            If StdFunc.IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSD.xml") = True And StdFunc.IsFileExist("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSDCol.xml") = True Then bFileExist = True
             If bFileExist = False Then
                 lstLog.Items.Add("Cash Sales Detail File Not Found...")
                 Exit Sub
             End If
             DbRecordCount = 0
             sFieldName = ""
-            x = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSD.xml")
-            xCols = New StreamReader("C:\SmartAcc\SmartBizSQL\SmartData\Import\AcCSDCol.xml")
+            x = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSD.xml")
+            xCols = New StreamReader("C:\EldeNix\SmartBizSQL\SmartData\Import\AcCSDCol.xml")
             sXMLCols = ""
             ' Only the first line of the column file is read: column names separated by "|". An
             ' empty file gives Nothing here, which throws and is logged by the Catch.

@@ -96,7 +96,8 @@ Public Class frmLookup
     End Function
 
     Private Sub grdLookup_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdLookup.DoubleClick
-        btnOK_Click(sender, e)
+        ' Queued: Mono's DataGridView still uses its handle after this handler, and OK disposes it.
+        Me.BeginInvoke(New EventHandler(AddressOf btnOK_Click), sender, e)
     End Sub
 
     Private Sub frmLookup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

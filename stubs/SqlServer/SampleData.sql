@@ -1,8 +1,10 @@
--- A small sample back office for the SQL Server stand-in: one counter (C01) with a stock item,
--- its menus, customers, users, salespersons, promotions, and the Boost setting that the gateway
--- stand-in accepts when started with the key BOOST_KEY and secret BOOST_SECRET.
+-- A small sample back office for the SQL Server stand-in: the counter C01 with a stock item,
+-- its menus, customers, users, salespersons, promotions, the counter HQ (the window's default
+-- counter), and the Boost setting that the gateway stand-in accepts when started with the key
+-- BOOST_KEY and secret BOOST_SECRET.
 INSERT INTO SysParam VALUES ('2019.1 Build 0005');
 INSERT INTO AcStkCt VALUES ('C01');
+INSERT INTO AcStkCt VALUES ('HQ');
 INSERT INTO AcBoostSetting VALUES ('M0001', 'BOOST_KEY', 'BOOST_SECRET', '', 'Y');
 INSERT INTO AcSM (Code, Name, Commission, IsNew, CreateBy, CreateDate, EditBy, EditDate) VALUES ('SM01', 'Sales One', 2.5, 'N', 'ADMIN', '2026-01-01 09:00:00.000', 'ADMIN', '2026-01-01 09:00:00.000');
 INSERT INTO AcSMCounter VALUES ('SM01', 'C01', 'Y');
