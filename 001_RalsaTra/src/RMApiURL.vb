@@ -36,7 +36,7 @@ Public Module RMApiURL
     ''' below, these ignore GlobalSetting.SANDBOX_MODE, so the caller picks one.
     ''' </summary>
     Public Const PostAuthenticationURL_SB As String = "https://sb-oauth.rensario.my/v1/token"
-    Public Const PostAuthenticationURL As String = "https://oauth.rensario.my"
+    Public Const PostAuthenticationURL As String = "https://oauth.rensario.my/v1/token"
     ''' <summary>
     ''' These end in "?" so query parameters can be appended directly.
     ''' </summary>
