@@ -38,29 +38,31 @@ Public Module SignatureModule
     ''' </summary>
     Public Function GenerateSignature(URLTextString As String) As String
         Dim privateRSAKey As String = My.Resources.PrivateRSAKeyXML '' xml
-        Dim RSAPrivateKey As New RSACryptoServiceProvider()
+        Using RSAPrivateKey As New RSACryptoServiceProvider()
 
-        RSAPrivateKey.FromXmlString(privateRSAKey)
-        ' The signature covers these bytes in the system default code page, not UTF-8.
-        Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
+            RSAPrivateKey.FromXmlString(privateRSAKey)
+            ' The signature covers these bytes in the system default code page, not UTF-8.
+            Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
 
-        Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
-        Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
-        Return SignatureString
+            Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
+            Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
+            Return SignatureString
+        End Using
     End Function
 
     ''' <summary>
     ''' Same as the overload above, but the caller supplies the key XML.
     ''' </summary>
     Public Function GenerateSignature(ByVal URLTextString As String, privateRSAKey As String) As String
-        Dim RSAPrivateKey As New RSACryptoServiceProvider()
+        Using RSAPrivateKey As New RSACryptoServiceProvider()
 
-        RSAPrivateKey.FromXmlString(privateRSAKey)
-        Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
+            RSAPrivateKey.FromXmlString(privateRSAKey)
+            Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
 
-        Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
-        Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
-        Return SignatureString
+            Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
+            Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
+            Return SignatureString
+        End Using
     End Function
 
     ''' <summary>
