@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Addresses are rebuilt from GlobalSetting.SANDBOX_MODE on every read, so a mode change takes
-''' effect on the next read.
+''' effect on the next read, unless a value has been assigned to BaseUrl.
 ''' </summary>
 Public Module ApiUrl
     Private _baseAuthUrl As String = "https://stage-wallet.boostorium.com"
@@ -51,13 +51,15 @@ Public Module ApiUrl
     End Property
 
     Private _BaseUrl As String = "https://stage-wallet.boostorium.com/api/v1.0"
+    Private _BaseUrlAssigned As Boolean = False
     Public Property BaseUrl As String
         Get
-            _BaseUrl = GetBaseUrl()
+            If Not _BaseUrlAssigned Then _BaseUrl = GetBaseUrl()
             Return _BaseUrl
         End Get
         Set(ByVal value As String)
             _BaseUrl = value
+            _BaseUrlAssigned = True
         End Set
     End Property
 
