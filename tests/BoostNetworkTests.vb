@@ -86,6 +86,12 @@ Public Class BoostNetworkTests
         Assert.True(done.Wait(10000))
         Assert.Contains("""posRefNum"":""ASYNC""", reply)
         Assert.Contains("""customerLast4DigitMSISDN"":""8888""", reply)
+
+        done.Reset()
+        Dim unset As String = Nothing
+        Assert.True(manager.DoPostPaymentTransactionRequestAsync(New ApiPaymentTransactionRequestData With {.merchantId = "M1", .outletId = "O1", .posId = "P1",
+            .posRefNum = "ASYNC2", .amount = 4, .customerToken = "99998888"}, result, unset, err, CancellationToken.None, handler))
+        Assert.True(done.Wait(10000))
     End Sub
 
     <Fact>

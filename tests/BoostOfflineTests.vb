@@ -15,7 +15,7 @@ Public Class BoostOfflineTests
         Assert.Equal("E0046", coded.GetErrorCode())
         Assert.Equal("Duplicate", coded.GetErrorMessage())
 
-        Assert.Null(BoostAPIManager.SerializedErrorMessage(""))
+        Assert.Null(BoostAPIManager.SerializedErrorMessage("").GetErrorCode())
     End Sub
 
     <Fact>

@@ -216,8 +216,8 @@ Public Class BoostAPIManager
 
 
     ''' <summary>
-    ''' Holds the client of the most recent async call. The cancellation callback reads this field
-    ''' when it fires, not when it was registered.
+    ''' Holds the client of the most recent async call. The cancellation callback uses the client
+    ''' of the call that registered it.
     ''' </summary>
     Private _asyncClient As WebClient
     ''' <summary>
@@ -271,26 +271,34 @@ Public Class BoostAPIManager
         Dim postContent As String = JsonConvert.SerializeObject(PostData, BoostJsonSerializer.GetInstance.GetJsonSerializerSetting)
         Try
 
-            _asyncClient = New WebClient()
+            Dim client As New WebClient()
+            _asyncClient = client
 
-            RemoveHandler _asyncClient.UploadStringCompleted, UploadStringCompletedArgs
-            AddHandler _asyncClient.UploadStringCompleted, UploadStringCompletedArgs
+            RemoveHandler client.UploadStringCompleted, UploadStringCompletedArgs
+            AddHandler client.UploadStringCompleted, UploadStringCompletedArgs
 
-            SetApiClientHeader(_asyncClient, _jsonContentType)
+            SetApiClientHeader(client, _jsonContentType)
 
             ' CancelAsync ends the upload with Cancelled set on the completion event args rather
             ' than throwing here.
-            CancellationToken.Register(Sub()
-                                           _asyncClient.CancelAsync()
-                                       End Sub)
+            Dim registration As CancellationTokenRegistration = CancellationToken.Register(Sub()
+                                                                                                client.CancelAsync()
+                                                                                            End Sub)
+
+            AddHandler client.UploadStringCompleted, Sub(sender As Object, e As UploadStringCompletedEventArgs)
+                                                         registration.Dispose()
+                                                         client.Dispose()
+                                                     End Sub
 
             Dim address As Uri = New Uri(url)
 
             ' Returns at once. The response or error reaches the caller's UploadStringCompleted
             ' handler, not the Catch blocks below.
-            _asyncClient.UploadStringAsync(address, method.ToUpper, postContent)
+            client.UploadStringAsync(address, method.ToUpper, postContent)
 
-            apiResult = JsonConvert.DeserializeObject(Of ApiPaymentTransactionRequestResult)(jsonResult)
+            If Not String.IsNullOrEmpty(jsonResult) Then
+                apiResult = JsonConvert.DeserializeObject(Of ApiPaymentTransactionRequestResult)(jsonResult)
+            End If
 
             ' True means only that the upload was started.
             Return True
@@ -644,13 +652,13 @@ Public Class BoostAPIManager
         If Not String.IsNullOrWhiteSpace(resp) Then
             exObj = JsonConvert.DeserializeObject(Of ApiWebErrorResult) _
             (resp, BoostJsonSerializer.GetInstance().GetJsonSerializerSetting)
-            errorResult = exObj
         End If
+        errorResult = exObj
 
         Dim exObj2 As New ApiErrorCodeResult
-        ' Two error shapes are tried: error/error_description first. If that yields no error text,
-        ' including for an empty body, the body is read again as an error-code result.
-        If String.IsNullOrWhiteSpace(exObj.error) Then
+        ' Two error shapes are tried: error/error_description first. If that yields no error text
+        ' from a non-empty body, the body is read again as an error-code result.
+        If String.IsNullOrWhiteSpace(exObj.error) AndAlso Not String.IsNullOrWhiteSpace(resp) Then
             exObj2 = JsonConvert.DeserializeObject(Of ApiErrorCodeResult) _
             (resp, BoostJsonSerializer.GetInstance().GetJsonSerializerSetting)
             errorResult = exObj2
@@ -672,11 +680,11 @@ Public Class BoostAPIManager
         If Not String.IsNullOrWhiteSpace(errorJson) Then
             exObj1 = JsonConvert.DeserializeObject(Of ApiWebErrorResult) _
             (errorJson)
-            exObj = exObj1
         End If
+        exObj = exObj1
 
         Dim exObj2 As New ApiErrorCodeResult
-        If String.IsNullOrWhiteSpace(exObj1.error) Then
+        If String.IsNullOrWhiteSpace(exObj1.error) AndAlso Not String.IsNullOrWhiteSpace(errorJson) Then
             exObj2 = JsonConvert.DeserializeObject(Of ApiErrorCodeResult) _
             (errorJson)
             exObj = exObj2
