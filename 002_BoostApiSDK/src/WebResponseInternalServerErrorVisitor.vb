@@ -26,7 +26,7 @@ Class WebResponseInternalServerErrorVisitor
         Dim _message As String = "Boost Server encounter an error. Please contact Boost, Vendor or Administrator for more details."
 
         ' Append the response content, if any.
-        If (webEx.Response.ContentLength > 0) Then
+        If (webEx.Response.ContentLength <> 0) Then
 
             _message += System.Environment.NewLine
 
