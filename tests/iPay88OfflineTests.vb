@@ -24,6 +24,7 @@ Public Class iPay88OfflineTests
     Public Sub PaymentTypeLookups()
         Assert.Equal("88MBOOST", GetPaymentTypeNames(PaymentTypesEnum.BoostMerchantScan))
         Assert.Equal(PaymentTypesEnum.WeChatPayQR_CNY, GetPaymentTypeByPaymentTypeName("88UWCPCN"))
+        Assert.Equal(PaymentTypesEnum.None, GetPaymentTypeByPaymentTypeName("NOPE"))
         Assert.Equal("AliPay", GetPaymentTypeShortDescription(PaymentTypesEnum.AliPayUserScan))
         Assert.Equal("iPay88 TouchNGo Merchant Scan", GetPaymentTypeDescription(PaymentTypesEnum.TouchNGoMerchantScan))
         Assert.Throws(Of KeyNotFoundException)(Function() GetPaymentTypeNames(PaymentTypesEnum.BoostUserScan))

@@ -61,7 +61,7 @@ Public Module PaymentType
         Dim resultEnum As PaymentTypesEnum = PaymentTypesEnum.None
 
         resultEnum = (From entry In _PaymentTypeNameDic
-                    Where entry.Value = PaymentTypeNameStr).Select(Function(entry) entry.Key).FirstOrDefault
+                    Where entry.Value = PaymentTypeNameStr).Select(Function(entry) entry.Key).DefaultIfEmpty(PaymentTypesEnum.None).First
 
         Return resultEnum
     End Function
