@@ -17,9 +17,9 @@ Public Module XmlUtil
         ' Serializes the runtime type of the object, not the declared parameter type.
         Dim xmlSerializer As New XmlSerializer(xmlClass.GetType)
         Dim sb As New StringBuilder()
-        Dim xw As XmlWriter = XmlWriter.Create(sb, setting)
-
-        xmlSerializer.Serialize(xw, xmlClass)
+        Using xw As XmlWriter = XmlWriter.Create(sb, setting)
+            xmlSerializer.Serialize(xw, xmlClass)
+        End Using
         Return sb.ToString
 
     End Function
