@@ -30,15 +30,17 @@ Partial Public Class iPay88Manager
 
         ' Throws WebException for a timeout or a non-success HTTP status. The public callers
         ' handle that case.
-        Dim response As WebResponse = request.GetResponse()
-        dataStream = response.GetResponseStream()
-        Dim reader As New StreamReader(dataStream)
-        Dim responseFromServer As String = reader.ReadToEnd()
+        Using response As WebResponse = request.GetResponse()
+            dataStream = response.GetResponseStream()
+            Using reader As New StreamReader(dataStream)
+                Dim responseFromServer As String = reader.ReadToEnd()
 
-        reader.Close()
-        dataStream.Close()
-        response.Close()
-        Return responseFromServer
+                reader.Close()
+                dataStream.Close()
+                response.Close()
+                Return responseFromServer
+            End Using
+        End Using
     End Function
 
 
