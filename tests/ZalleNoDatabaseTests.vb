@@ -149,7 +149,9 @@ Public Class ZalleNoDatabaseTests
             File.Delete(Exported(table & ".xml"))
         Next
         SetText("txtCounter", "C01")
+        Execute("Update AcDefAcc Set Card4 = 'VISA'")
         Assert.Equal({"Export Data Succeeded."}, _ui.Raise("btnExport"))
+        Assert.Contains("<Card4Desc>Visa Card</Card4Desc>", File.ReadAllText(Exported("AcDefAcc.xml")))
         For Each table In tables
             Assert.True(File.Exists(Exported(table & "Col.xml")), table)
             Assert.Contains("<" & table & ">", File.ReadAllText(Exported(table & ".xml")))

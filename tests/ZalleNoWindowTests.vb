@@ -144,7 +144,8 @@ Public Class ZalleNoWindowTests
                 Assert.Contains("WorkingDirectory=" & folder, shortcut)
             Next
 
-            Assert.Equal({"Some Socket Is Not Created Successfully"}, range("8101", "8101"))
+            Assert.Equal({"Some Socket Is Not Created Successfully"}, range("8101", "8103"))
+            Assert.Contains("<value>8103</value>", File.ReadAllText(source & "ZalleNo\8103\ZalleNo.exe.config"))
             Assert.Contains("Folder - " & source & "ZalleNo\8101 Already Exist. Please Check.", _ui.OnUi(Function() _ui.Item(Of ListBox)("lstLog").Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()))
         Finally
             Directory.SetCurrentDirectory(home)

@@ -352,7 +352,7 @@ Partial Public Class Form1
 
     Private Sub txtPort_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPort.Validating, edtFromPort.Validating
         Dim txtBox As TextBox = CType(sender, TextBox)
-        StdFunc.IsAllDigits(txtBox.Text)
+        e.Cancel = Not StdFunc.IsAllDigits(txtBox.Text)
     End Sub
 
     Private Sub btnCreateSocket_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateSocket.Click
@@ -413,7 +413,7 @@ Partial Public Class Form1
                         FileCopy("C:\EldeNix\TouchNPOS\SLR.dll", sFolderPath & "\SLR.dll")
                         FileCopy("C:\EldeNix\TouchNPOS\SLRConnectionLib.dll", sFolderPath & "\SLRConnectionLib.dll")
 
-                        SaveNewSocketServerXML(sFolderPath & "\ZalleNo.exe.config", CStr(iPort))
+                        SaveNewSocketServerXML(sFolderPath & "\ZalleNo.exe.config", i.ToString)
 
                         ' Replaces the literal "<value>8099</value>" in the copied config with
                         ' this folder's port, for example "<value>8101</value>" for folder 8101.
@@ -425,8 +425,6 @@ Partial Public Class Form1
 
                         lstLog.Items.Add("Socket " & i.ToString & " Created")
 
-                        ' iPort advances only after a folder is fully created, while i advances on
-                        ' every pass.
                         iPort = iPort + 1
                     Catch ex As Exception
                         MsgBox(ex.Message)
@@ -505,22 +503,26 @@ Partial Public Class Form1
                 result = result & "|" & dt.Columns.Item(i).ToString
             Next
 
-            Dim writer1 As StreamWriter
-            Dim writer2 As StreamWriter
+            Dim writer1 As StreamWriter = Nothing
+            Dim writer2 As StreamWriter = Nothing
             Try
                 writer1 = New StreamWriter("C:\EldeNix\SmartBizSQL\SmartData\Export\" & sTableName & ".xml")
                 writer2 = New StreamWriter("C:\EldeNix\SmartBizSQL\SmartData\Export\" & sTableName & "Col.xml")
             Catch ex As Exception
+                If writer1 IsNot Nothing Then writer1.Close()
                 MsgBox(ex.Message)
-                Exit Sub
+                Throw
             End Try
 
-            writer2.Write(result)
+            Try
+                writer2.Write(result)
 
-            dt.WriteXml(writer1)
-            writer1.Close()
+                dt.WriteXml(writer1)
+            Finally
+                writer1.Close()
 
-            writer2.Close()
+                writer2.Close()
+            End Try
         End If
     End Sub
 
@@ -547,7 +549,7 @@ Partial Public Class Form1
             ExportTable("SELECT Code, Name, Address1, Address2, Address3, Address4, Area, Tel1, Tel2, Fax, Email, Password, Race, IsNull(DOB, 0) as DOB, Occupation, MaritalStatus, IncomeCode, CreateBy, CreateDate, EditBy, EditDate, SalesPerson, Gender, Name1, HandPhone, Contact1, Contact2, AllowExceed, IsMember, ICNo, MemberNo, IsNull(PointMethod, 0) as PointMethod, IsNull(PriceCode, 0) as PriceCode, IsNull(CustomerDiscount1, 0) as CustomerDiscount1, IsNull(CustomerDiscount2, 0) as CustomerDiscount2, IsNull(CustomerDiscount3, 0) as CustomerDiscount3, IsNull(CustomerDiscount4, 0) as CustomerDiscount4, CardGroup, CustomerTermID, IsNull(JoinDate, 0) as JoinDate, IsNull(ExpireDate, 0) as ExpireDate, IsNull(MarriageDate, 0) as MarriageDate, Active, IsNull(PointBal1, 0) as PointBal1, IsNull(PointBal2, 0) as PointBal2, Notes, Type FROM AcCard Where Type <> 'S' and Active = 'Y'", "AcCard")
             ExportTable("Select Code, Name,CreateDate,CreateBy,EditDate,EditBy,FNBPassword,Active,IsSupervisor from AcPersonal", "AcPersonal")
             ExportTable("Select * from AcSM", "AcSM")
-            ExportTable("Select Card1,Card2,Card3,Card4,Card5,AllowPoint, Points,PointAmount,PwpGrp1,PwpGrp2,PwpGrp3, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card1),'') as Card1Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card2),'') as Card2Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card3),'') as Card3Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card5),'') as Card4Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card4),'') as Card5Desc, fGSTRate,sGSTTax,fNonGSTRate,sNonGSTTax,DefaultDepartment,Cash,Currency,GstSalesTaxCode,GstNonTaxCode, GSTEffectiveDate,sIsGST from AcDefAcc", "AcDefAcc")
+            ExportTable("Select Card1,Card2,Card3,Card4,Card5,AllowPoint, Points,PointAmount,PwpGrp1,PwpGrp2,PwpGrp3, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card1),'') as Card1Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card2),'') as Card2Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card3),'') as Card3Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card4),'') as Card4Desc, IsNull((Select Description from AcAcc Where Code = AcDefacc.Card5),'') as Card5Desc, fGSTRate,sGSTTax,fNonGSTRate,sNonGSTTax,DefaultDepartment,Cash,Currency,GstSalesTaxCode,GstNonTaxCode, GSTEffectiveDate,sIsGST from AcDefAcc", "AcDefAcc")
             ExportTable("Select * from AcPosMenu", "AcPosMenu")
             ExportTable("Select * from AcPosCatMenu", "AcPosCatMenu")
             ExportTable("Select * from AcPosItemMenu", "AcPosItemMenu")
