@@ -22,8 +22,8 @@ Partial Public Class Form1
         Dim s As String
         Dim drNewRow As DataRow
         Dim intI As Integer
-        Dim MyReader As StreamReader
-        Dim MySchema As StreamReader
+        Dim MyReader As StreamReader = Nothing
+        Dim MySchema As StreamReader = Nothing
         Dim sc As String
 
         Try
@@ -112,6 +112,9 @@ Partial Public Class Form1
             ' Any failure ends the whole import. Rows inserted before the failing row stay in the
             ' database, and the rest of the file is skipped.
             lstLog.Items.Add("Error Update Misc Data " & ex.Message.ToString())
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+            If MySchema IsNot Nothing Then MySchema.Close()
         End Try
     End Sub
 
@@ -127,8 +130,8 @@ Partial Public Class Form1
         Dim s As String
         Dim drNewRow As DataRow
         Dim intI As Integer
-        Dim MyReader As StreamReader
-        Dim MySchema As StreamReader
+        Dim MyReader As StreamReader = Nothing
+        Dim MySchema As StreamReader = Nothing
         Dim sc As String
 
         Try
@@ -205,6 +208,9 @@ Partial Public Class Form1
             ' As with the other imports, one bad row stops the remaining rows. Rows written
             ' earlier are kept.
             lstLog.Items.Add("Error Update Cash In Out Data " & ex.Message.ToString())
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+            If MySchema IsNot Nothing Then MySchema.Close()
         End Try
     End Sub
 
@@ -220,8 +226,8 @@ Partial Public Class Form1
         Dim s As String
         Dim drNewRow As DataRow
         Dim intI As Integer
-        Dim MyReader As StreamReader
-        Dim MySchema As StreamReader
+        Dim MyReader As StreamReader = Nothing
+        Dim MySchema As StreamReader = Nothing
         Dim sc As String
 
         Try
@@ -343,6 +349,9 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             lstLog.Items.Add("Error Update Cash Count Data " & ex.Message.ToString())
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+            If MySchema IsNot Nothing Then MySchema.Close()
         End Try
     End Sub
 
@@ -358,8 +367,8 @@ Partial Public Class Form1
         Dim s As String
         Dim drNewRow As DataRow
         Dim intI As Integer
-        Dim MyReader As StreamReader
-        Dim MySchema As StreamReader
+        Dim MyReader As StreamReader = Nothing
+        Dim MySchema As StreamReader = Nothing
         Dim sc As String
 
         Try
@@ -498,6 +507,9 @@ Partial Public Class Form1
             ' The message reports only the first exception. Documents already deleted and
             ' reinserted before it stay as written.
             lstLog.Items.Add("Error Update Cash Sales Master Data " & ex.Message.ToString())
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+            If MySchema IsNot Nothing Then MySchema.Close()
         End Try
     End Sub
 
