@@ -28,7 +28,7 @@ Module StdFunc
     ByVal FullPath As String, _
     Optional ByVal ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As System.IO.StreamWriter
+        Dim objReader As System.IO.StreamWriter = Nothing
         Try
             objReader = New System.IO.StreamWriter(FullPath)
             objReader.Write(strData)
@@ -38,6 +38,8 @@ Module StdFunc
             ' Handle exception if any
             ErrInfo = Ex.Message
 
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
         Return bAns
     End Function
@@ -73,7 +75,7 @@ Module StdFunc
             shortcut.WindowStyle = 1
             shortcut.Description = shortcutName
             shortcut.WorkingDirectory = workingDir
-            shortcut.IconLocation = targetFullpath
+            shortcut.IconLocation = IO.Path.Combine(workingDir, iconFile) & "," & iconNumber
             ' Save the shortcut.
             shortcut.Save()
 
