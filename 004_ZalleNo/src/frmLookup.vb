@@ -109,8 +109,10 @@ Public Class frmLookup
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim row As DataRow = CType(bsLookup.Current, DataRowView).Row
-        sLookupResult = grdLookup.Item(sLocalField, grdLookup.CurrentRow.Index).Value.ToString
+        If bsLookup.Current IsNot Nothing Then
+            Dim row As DataRow = CType(bsLookup.Current, DataRowView).Row
+            sLookupResult = grdLookup.Item(sLocalField, grdLookup.CurrentRow.Index).Value.ToString
+        End If
 
         Me.Close()
 
