@@ -17,6 +17,8 @@ Partial Public Class Form1
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ImportCashSalesDData()
+        Dim x As StreamReader = Nothing
+        Dim xCols As StreamReader = Nothing
         Try
             Dim sFieldName As String = ""
             Dim dt As New DataTable
@@ -27,9 +29,6 @@ Partial Public Class Form1
             '--------------------------------------------------------------
             Dim RecordCount As Integer
             Dim sXMLImportPath As String = ""
-
-            Dim x As StreamReader
-            Dim xCols As StreamReader
 
             Dim sReadXMLCols As String = ""
             Dim sXMLCols As String = ""
@@ -114,6 +113,9 @@ Partial Public Class Form1
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Cash Sales Detail Data " & ex.Message.ToString)
+        Finally
+            If x IsNot Nothing Then x.Close()
+            If xCols IsNot Nothing Then xCols.Close()
         End Try
     End Sub
 
