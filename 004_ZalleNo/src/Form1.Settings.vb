@@ -471,7 +471,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTitle.Click
+    Private Sub lblTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTitle.Click
 
     End Sub
 

@@ -28,18 +28,18 @@ Module StdFunc
     ByVal FullPath As String, _
     Optional ByVal ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As System.IO.StreamWriter = Nothing
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Try
-            objReader = New System.IO.StreamWriter(FullPath)
-            objReader.Write(strData)
-            objReader.Close()
+            objWriter = New System.IO.StreamWriter(FullPath)
+            objWriter.Write(strData)
+            objWriter.Close()
             bAns = True
         Catch Ex As Exception
             ' Handle exception if any
             ErrInfo = Ex.Message
 
         Finally
-            If objReader IsNot Nothing Then objReader.Close()
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
         Return bAns
     End Function
