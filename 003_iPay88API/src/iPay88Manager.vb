@@ -181,9 +181,8 @@ Partial Public Class iPay88Manager
     Private Function ReturnWebExceptionResponse(webEx As WebException) As String
         Dim resultMsg As String = webEx.Message & Environment.NewLine
         If webEx.Response IsNot Nothing Then
-            ' This converts the status name back to its number. For example, NotFound becomes 404.
-            ' The DirectCast assumes the response is HTTP.
-            Dim statusCode As Integer = CInt([Enum].Parse(GetType(System.Net.HttpStatusCode), CStr(DirectCast(webEx.Response, HttpWebResponse).StatusCode)))
+            ' The status number, for example 404 for NotFound. The DirectCast assumes the response is HTTP.
+            Dim statusCode As Integer = CInt(DirectCast(webEx.Response, HttpWebResponse).StatusCode)
             resultMsg = resultMsg & String.Format("Status Code : {0}", statusCode) & Environment.NewLine
             resultMsg = resultMsg & String.Format("Status Description : {0}", DirectCast(webEx.Response, HttpWebResponse).StatusDescription) & Environment.NewLine
 

@@ -111,7 +111,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Any failure ends the whole import. Rows inserted before the failing row stay in the
             ' database, and the rest of the file is skipped.
-            lstLog.Items.Add("Error Update Misc Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Misc Data " & ex.Message)
         Finally
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
@@ -207,7 +207,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' As with the other imports, one bad row stops the remaining rows. Rows written
             ' earlier are kept.
-            lstLog.Items.Add("Error Update Cash In Out Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Cash In Out Data " & ex.Message)
         Finally
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
@@ -348,7 +348,7 @@ Partial Public Class Form1
                 Me.Refresh()
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Cash Count Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Cash Count Data " & ex.Message)
         Finally
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' The message reports only the first exception. Documents already deleted and
             ' reinserted before it stay as written.
-            lstLog.Items.Add("Error Update Cash Sales Master Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Cash Sales Master Data " & ex.Message)
         Finally
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()

@@ -126,10 +126,10 @@ Partial Public Class Form1
     ''' SqlClient string for txtConnStr.
     ''' </summary>
     Private Sub GenConnString()
-        sRemConnStr = "Server=" & txtServerName.Text.ToString & ";Database=" & txtDbName.Text.ToString & ";UserId=" & txtUserName.Text.ToString & _
-            ";Password=" & txtPassword.Text.ToString & ";"
-        txtConnStr.Text = "Data Source=" & txtServerName.Text.ToString & ";Initial Catalog=" & txtDbName.Text.ToString & ";Persist Security Info=True;" & _
-            "User ID=" & txtUserName.Text.ToString & ";Password=" & txtPassword.Text.ToString
+        sRemConnStr = "Server=" & txtServerName.Text & ";Database=" & txtDbName.Text & ";UserId=" & txtUserName.Text & _
+            ";Password=" & txtPassword.Text & ";"
+        txtConnStr.Text = "Data Source=" & txtServerName.Text & ";Initial Catalog=" & txtDbName.Text & ";Persist Security Info=True;" & _
+            "User ID=" & txtUserName.Text & ";Password=" & txtPassword.Text
     End Sub
 
     ''' <summary>
@@ -179,7 +179,7 @@ Partial Public Class Form1
 
                     If Not SmartUpdaterInfo.Instance().IsVersionCompatible(sVersion) Then
                         instance.Close()
-                        lblConnDb.Text = txtDbName.Text.ToString & "- Error " & vbCrLf & "Version Not Compatible." & vbCrLf & _
+                        lblConnDb.Text = txtDbName.Text & "- Error " & vbCrLf & "Version Not Compatible." & vbCrLf & _
                                         "Please update to version " & sVersion
                         lblConnDb.ForeColor = Color.Red
                         plConnection.Visible = True
@@ -189,14 +189,14 @@ Partial Public Class Form1
                     End If
 
                 Catch ex As Exception
-                    lblConnDb.Text = txtDbName.Text.ToString & "- Version Not Compatible"
+                    lblConnDb.Text = txtDbName.Text & "- Version Not Compatible"
                     lblConnDb.ForeColor = Color.Red
                     plConnection.Visible = True
                     Return False
                 End Try
 
             Catch ex As Exception
-                lblConnDb.Text = txtDbName.Text.ToString & "- Error"
+                lblConnDb.Text = txtDbName.Text & "- Error"
                 lblConnDb.ForeColor = Color.Red
                 plConnection.Visible = True
                 Return False
@@ -310,7 +310,7 @@ Partial Public Class Form1
             command.ExecuteNonQuery()
 
         Catch ex As SqlException
-            lstLog.Items.Add(ex.Message.ToString & " " & Now.ToString)
+            lstLog.Items.Add(ex.Message & " " & Now.ToString)
         End Try
 
         connection.Close()
@@ -341,7 +341,7 @@ Partial Public Class Form1
             tw.WriteEndDocument()
             tw.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub

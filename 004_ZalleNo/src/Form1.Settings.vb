@@ -112,7 +112,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Cash Sales Detail Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Cash Sales Detail Data " & ex.Message)
         Finally
             If x IsNot Nothing Then x.Close()
             If xCols IsNot Nothing Then xCols.Close()
