@@ -28,8 +28,7 @@ Public Module SignatureModule
         End If
 
         Content(0) = encodedData
-        Dim urlTextString As String = String.Format(formatString, Content)
-        Return urlTextString
+        Return String.Format(formatString, Content)
     End Function
 
     ''' <summary>
@@ -45,8 +44,7 @@ Public Module SignatureModule
             Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
 
             Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
-            Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
-            Return SignatureString
+            Return Convert.ToBase64String(bytesSigned)
         End Using
     End Function
 
@@ -60,8 +58,7 @@ Public Module SignatureModule
             Dim URLtextBytes As Byte() = Encoding.Default.GetBytes(URLTextString)
 
             Dim bytesSigned As Byte() = RSAPrivateKey.SignData(URLtextBytes, CryptoConfig.MapNameToOID("SHA256"))
-            Dim SignatureString As String = Convert.ToBase64String(bytesSigned)
-            Return SignatureString
+            Return Convert.ToBase64String(bytesSigned)
         End Using
     End Function
 

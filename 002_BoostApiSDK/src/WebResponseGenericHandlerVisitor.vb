@@ -18,8 +18,7 @@ Public Class WebResponseGenericHandlerVisitor
     Private Function GetWebExceptionGenericResponse(ByVal webEx As WebException) As ApiErrorResult
         ' The cast is needed because FactoryMethod returns Object.
         Dim _webExceptionGenericResponseHelper = CType(WebExceptionGenericResponseHelper.FactoryMethod(), WebExceptionGenericResponseHelper)
-        Dim _apiErrorResult = _webExceptionGenericResponseHelper.WebExceptionGenericResponse(webEx)
-        Return _apiErrorResult
+        Return _webExceptionGenericResponseHelper.WebExceptionGenericResponse(webEx)
     End Function
 
 End Class

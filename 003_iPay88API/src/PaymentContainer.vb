@@ -20,17 +20,14 @@ Public Class PaymentSignatureContainer
 
         ' The fields are joined with no separators and in a fixed order. Reordering them changes
         ' every signature. Nothing fields concatenate as empty text.
-        Dim combinedString As String = Me.MerchantKey & Me.MerChantId & Me.RefNo & amountString & Me.Currency & Me.BarCode & Me.TerminalId
-        Return combinedString
+        Return Me.MerchantKey & Me.MerChantId & Me.RefNo & amountString & Me.Currency & Me.BarCode & Me.TerminalId
     End Function
 
     ''' <summary>
     ''' Combine stuffs and generate SHA-256 String 
     ''' </summary>
     Public Function GenerateSHA256String() As String
-        Dim combineStr As String = Me.CombineString()
-        Dim result As String = SignatureUtil.GenerateSHA256String(combineStr)
-        Return result
+        Return SignatureUtil.GenerateSHA256String(Me.CombineString())
     End Function
 
 End Class
@@ -61,8 +58,7 @@ Public Class RefundSignatureContainer
         ' Uses the same amount rule as the payment signature. For example, 10 becomes "10.00",
         ' then "1000".
         Dim amountString As String = Me.Amount.ToString("F").Replace(",", "").Replace(".", "")
-        Dim combinedString As String = Me.Merchantkey & Me.MerchantId & Me.TransId & amountString & Me.Currency
-        Return combinedString
+        Return Me.Merchantkey & Me.MerchantId & Me.TransId & amountString & Me.Currency
     End Function
 
 
@@ -70,9 +66,7 @@ Public Class RefundSignatureContainer
     ''' Returns a Base64 SHA-1 digest, not the lowercase hex SHA-256 used for payments.
     ''' </summary>
     Public Function GenerateSHA1String() As String
-        Dim combineStr As String = Me.CombineString()
-        Dim result As String = SignatureUtil.GenerateSHA1String(combineStr)
-        Return result
+        Return SignatureUtil.GenerateSHA1String(Me.CombineString())
     End Function
 
 End Class
