@@ -33,12 +33,7 @@ Partial Public Class iPay88Manager
         Using response As WebResponse = request.GetResponse()
             dataStream = response.GetResponseStream()
             Using reader As New StreamReader(dataStream)
-                Dim responseFromServer As String = reader.ReadToEnd()
-
-                reader.Close()
-                dataStream.Close()
-                response.Close()
-                Return responseFromServer
+                Return reader.ReadToEnd()
             End Using
         End Using
     End Function
