@@ -236,6 +236,20 @@ Public Class ZalleNoDatabaseTests
         Assert.Equal(2, CInt(_db.Scalar("Select Count(*) From AcCSDPOSUpload Where DocumentNo = 'IMP01' And StockID = 'ST001'")))
         Assert.Equal(0, CInt(_db.Scalar("Select Count(*) From AcCSDPOSUpload Where StockID = 'OLD'")))
         Assert.Contains(Log(), Function(l) l.StartsWith("Update Cash Sales Detail Record Completed..."))
+
+        ' A row with an empty number stops its import and leaves the stored row as it was.
+        WriteImport("AcCshinOut", "AcCshInOut", {Row("DocumentNo", "CIO01", "Amount", "")})
+        WriteImport("AcCshcnt", "AcCshCnt", {Row("DocumentNo", "CNT01", "CountTotal", "")})
+        WriteImport("AcCSM", "AcCSMPOSUpload", {Row("DocumentNo", "IMP01", "NetAmount", "", "Tax1AcGstTaxCode", "SR")})
+        WriteImport("AcCSD", "AcCSDPOSUpload", {Row("DocumentNo", "IMP01", "ItemNo", "1", "RecNo", ""), Row("DocumentNo", "IMP01", "ItemNo", "2", "RecNo", "2", "Cost", "")})
+        Assert.Equal({"Import Data Succeeded."}, _ui.Raise("bnImport"))
+        For Each import In {"Cash In Out", "Cash Count", "Cash Sales Master", "Cash Sales Detail"}
+            Assert.Contains(Log(), Function(l) l.StartsWith("Error Update " & import & " Data "))
+        Next
+        Assert.Equal(5D, CDec(_db.Scalar("Select Sum(Amount) From AcCshInOut Where DocumentNo = 'CIO01'")))
+        Assert.Equal(150D, CDec(_db.Scalar("Select CountTotal From AcCshCnt Where DocumentNo = 'CNT01'")))
+        Assert.Equal(12D, CDec(_db.Scalar("Select NetAmount From AcCSMPOSUpload Where DocumentNo = 'IMP01'")))
+        Assert.Equal(2, CInt(_db.Scalar("Select Count(*) From AcCSDPOSUpload Where DocumentNo = 'IMP01' And StockID = 'ST001'")))
     End Sub
 
     <Fact>

@@ -173,14 +173,18 @@ Partial Public Class Form1
             Me.Refresh()
             AcCshInOutTableAdapter.Connection.ConnectionString = txtConnStr.Text
 
-            ' Rows are written one at a time with no surrounding transaction. A failure partway
+            ' Rows are written one at a time, each in its own transaction. A failure partway
             ' leaves the earlier documents already replaced.
             If intRec > 0 Then
+                AcCshInOutTableAdapter.Connection.Open()
                 For Each drNewRow In MyTable.Rows
                     intCount += 1
+                    Dim transaction As SqlTransaction = AcCshInOutTableAdapter.Connection.BeginTransaction()
+                    AcCshInOutTableAdapter.Transaction = transaction
                     ' DeleteRecord runs first so the Insert that follows does not duplicate a
-                    ' DocumentNo already stored. If that Insert then fails, the deleted row is not
-                    ' restored, and the Catch ends the import.
+                    ' DocumentNo already stored. If that Insert then fails, the transaction is not
+                    ' committed, closing the connection restores the deleted row, and the Catch
+                    ' ends the import.
                     AcCshInOutTableAdapter.DeleteRecord(drNewRow.Item("DocumentNo").ToString)
                     ' The argument order must match the adapter's Insert signature. Date and time
                     ' come from separate elements, DocumentDate and DocumentTime, each parsed on
@@ -199,6 +203,7 @@ Partial Public Class Form1
                                                   drNewRow.Item("EditBy").ToString, _
                                                   CType(drNewRow.Item("EditDate"), DateTime), _
                                                   drNewRow.Item("Counter").ToString)
+                    transaction.Commit()
 
                 Next
                 lstLog.Items.Add("Update Cash In Out Completed..." & Now.ToLongTimeString)
@@ -209,6 +214,7 @@ Partial Public Class Form1
             ' earlier are kept.
             lstLog.Items.Add("Error Update Cash In Out Data " & ex.Message)
         Finally
+            AcCshInOutTableAdapter.Connection.Close()
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
         End Try
@@ -271,10 +277,13 @@ Partial Public Class Form1
             AcCshCntTableAdapter.Connection.ConnectionString = txtConnStr.Text
 
             If intRec > 0 Then
+                AcCshCntTableAdapter.Connection.Open()
                 For Each drNewRow In MyTable.Rows
                     intCount += 1
-                    ' Delete-then-insert per DocumentNo. If the file contains the same DocumentNo
-                    ' twice, the later row replaces the earlier one.
+                    Dim transaction As SqlTransaction = AcCshCntTableAdapter.Connection.BeginTransaction()
+                    AcCshCntTableAdapter.Transaction = transaction
+                    ' Delete-then-insert per DocumentNo, in one transaction. If the file contains the
+                    ' same DocumentNo twice, the later row replaces the earlier one.
                     AcCshCntTableAdapter.DeleteRecord(drNewRow.Item("DocumentNo").ToString)
                     ' This parameter order follows the Insert signature, not any grouping of the
                     ' denominations. Amt20 and Qty20 come after Balance, not beside the other Amt
@@ -343,6 +352,7 @@ Partial Public Class Form1
                                                 drNewRow.Item("IsClosed").ToString, _
                                                 drNewRow.Item("IsVoid").ToString, _
                                                 drNewRow.Item("DefaultType").ToString)
+                    transaction.Commit()
                 Next
                 lstLog.Items.Add("Update Cash Count Completed..." & Now.ToLongTimeString)
                 Me.Refresh()
@@ -350,6 +360,7 @@ Partial Public Class Form1
         Catch ex As Exception
             lstLog.Items.Add("Error Update Cash Count Data " & ex.Message)
         Finally
+            AcCshCntTableAdapter.Connection.Close()
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
         End Try
@@ -410,10 +421,13 @@ Partial Public Class Form1
             AcCSMPOSUploadTableAdapter.Connection.ConnectionString = txtConnStr.Text
 
             If intRec > 0 Then
+                AcCSMPOSUploadTableAdapter.Connection.Open()
                 For Each drNewRow In MyTable.Rows
                     intCount += 1
-                    ' Only the header row for this DocumentNo is deleted here. Nothing in this
-                    ' method touches any other table.
+                    Dim transaction As SqlTransaction = AcCSMPOSUploadTableAdapter.Connection.BeginTransaction()
+                    AcCSMPOSUploadTableAdapter.Transaction = transaction
+                    ' Only the header row for this DocumentNo is deleted here, in the transaction
+                    ' of its Insert. Nothing in this method touches any other table.
                     AcCSMPOSUploadTableAdapter.DeleteRecord(drNewRow.Item("DocumentNo").ToString)
                     ' Arguments are positional against the adapter's Insert. The literal "N"
                     ' between Counter and Terminal is always sent in place of a file value. Every
@@ -499,15 +513,18 @@ Partial Public Class Form1
                                                 drNewRow.Item("Tax1AcGstTaxCode").ToString, _
                                                 drNewRow.Item("IsGSTFullTaxInv").ToString, _
                                                 drNewRow.Item("IsInv").ToString)
+                    transaction.Commit()
                 Next
                 lstLog.Items.Add("Update Cash Sales Master Record Completed..." & Now.ToLongTimeString)
                 Me.Refresh()
             End If
         Catch ex As Exception
             ' The message reports only the first exception. Documents already deleted and
-            ' reinserted before it stay as written.
+            ' reinserted before it stay as written; closing the connection restores the one
+            ' whose Insert failed.
             lstLog.Items.Add("Error Update Cash Sales Master Data " & ex.Message)
         Finally
+            AcCSMPOSUploadTableAdapter.Connection.Close()
             If MyReader IsNot Nothing Then MyReader.Close()
             If MySchema IsNot Nothing Then MySchema.Close()
         End Try

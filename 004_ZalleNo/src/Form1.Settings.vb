@@ -87,21 +87,24 @@ Partial Public Class Form1
 
             If RecordCount > 0 Then
 
-                ' There is no transaction. A failure on one row stops the import and leaves the
-                ' earlier rows applied. Conversion errors, such as CDate or CDec on an empty
-                ' field, also end the loop this way.
+                ' Each row is replaced in its own transaction. A failure on one row stops the
+                ' import and leaves the earlier rows applied. Conversion errors, such as CDate or
+                ' CDec on an empty field, also end the loop this way.
+                Me.AcCSDPOSUploadTableAdapter.Connection.Open()
                 For Each Rows In dt.Rows
                     DbRecordCount = DbRecordCount + 1
-                    ' The existing row with this DocumentNo and ItemNo is always deleted first, so
-                    ' importing the same file again replaces rows instead of duplicating them.
-                    Me.AcCSDPOSUploadTableAdapter.DeleteRecord(Rows.Item("DocumentNo").ToString, CInt(Rows.Item("ItemNo")))
-                    ' Rows whose RecNo is not numeric are deleted above but never reinserted.
+                    ' Rows whose RecNo is not numeric are skipped, and the stored row stays.
                     If IsNumeric(Rows.Item("RecNo")) = True Then
+                        Dim transaction As SqlTransaction = Me.AcCSDPOSUploadTableAdapter.Connection.BeginTransaction()
+                        Me.AcCSDPOSUploadTableAdapter.Transaction = transaction
+                        ' The existing row with this DocumentNo and ItemNo is deleted first, so
+                        ' importing the same file again replaces rows instead of duplicating them.
+                        Me.AcCSDPOSUploadTableAdapter.DeleteRecord(Rows.Item("DocumentNo").ToString, CInt(Rows.Item("ItemNo")))
 
 
                         ' The value in the fourth position is always 0, whatever the XML holds.
                         Me.AcCSDPOSUploadTableAdapter.Insert(Rows.Item("DocumentNo").ToString, CInt(Rows.Item("ItemNo")), Rows.Item("StockID").ToString, CDec(0), CDec(Rows.Item("Cost")), CDec(Rows.Item("Price")), CDec(Rows.Item("Discount")), Rows.Item("Notes").ToString, Rows.Item("CreateBy").ToString, CDate(Rows.Item("CreateDate")), Rows.Item("EditBy").ToString, CDate(Rows.Item("EditDate")), Rows.Item("BarCode").ToString, Rows.Item("UOM").ToString, CDec(Rows.Item("UomQty")), CDec(Rows.Item("StkPoint1")), CDec(Rows.Item("StkPoint2")), CDec(Rows.Item("StkPoint3")), Rows.Item("StkPointMethod").ToString, Rows.Item("IsWeight").ToString, Rows.Item("IsPwp").ToString, Rows.Item("MixID").ToString, Rows.Item("IsSent").ToString, Rows.Item("IsStkQty").ToString, Rows.Item("IsFreeOne").ToString, Rows.Item("FOC").ToString, Rows.Item("MinPriceLogin").ToString, CInt(Rows.Item("Recno")), CDec(Rows.Item("ItemAmount")), CDec(Rows.Item("ItemTotal")), Rows.Item("NegativeQtyLogin").ToString, CDec(Rows.Item("DiscPercent")), Rows.Item("DiscountLogin").ToString, CDec(Rows.Item("StkPoint4")), CDec(Rows.Item("StkPoints")), CDec(Rows.Item("StkPointAmt")), Rows.Item("IsWeightItem").ToString, CDec(Rows.Item("MinimumPrice")), CDec(Rows.Item("PromoPrice")), CDec(Rows.Item("StkDiscQty")), CDec(Rows.Item("StkDiscount")), CDec(Rows.Item("PwpPrice")), CDec(Rows.Item("PwpAmount")), CDec(Rows.Item("DiscountPromo")), CDec(Rows.Item("DiscountQtyDisc")), CDec(Rows.Item("DiscountMixMatch")), CDec(Rows.Item("DiscountPWP")), CInt(Rows.Item("MixNoOfItem")), CDec(Rows.Item("MixDiscount")), CDec(Rows.Item("DiscountUser")), CInt(Rows.Item("FreeOneQty")), CDec(Rows.Item("StkGroupPoints")), CDec(Rows.Item("StkGroupPointAmount")), CDec(Rows.Item("TaxPerc")), Rows.Item("SMCode").ToString, CDec(Rows.Item("fGSTAmt")), CDec(Rows.Item("fGSTRate")), Rows.Item("sIsGSTCom").ToString, CDec(Rows.Item("GSTPrice")), Rows.Item("sIsGST").ToString, CDec(Rows.Item("PriceWGST")), CDec(Rows.Item("PriceWOGST")), CDec(Rows.Item("DiscWGST")), CDec(Rows.Item("DiscWOGST")), CDec(Rows.Item("ItemTotalWGST")), CDec(Rows.Item("GSTComAmt")), Rows.Item("GSTAccD").ToString, Rows.Item("GSTDeptD").ToString, Rows.Item("IsGSTTaxExc").ToString, Rows.Item("AcGSTTaxCode").ToString, CDec(Rows.Item("PriceInput")), Rows.Item("IsTradeIn").ToString)
-
+                        transaction.Commit()
 
                     End If
 
@@ -114,6 +117,7 @@ Partial Public Class Form1
         Catch ex As Exception
             lstLog.Items.Add("Error Update Cash Sales Detail Data " & ex.Message)
         Finally
+            Me.AcCSDPOSUploadTableAdapter.Connection.Close()
             If x IsNot Nothing Then x.Close()
             If xCols IsNot Nothing Then xCols.Close()
         End Try

@@ -1,8 +1,8 @@
 ' Stand-in for SQL Server, the back office database ZalleNo reaches through SqlClient. Not the
 ' real server: a TDS listener on 127.0.0.1 that logs in one SQL login or a Windows login (integrated
-' security, its SSPI token taken as given), serves one database held in a SQLite file, and hands
-' the SQL of batches and sp_executesql calls to SQLite (Microsoft.Data.Sqlite) after the few
-' rewrites the project's SQL needs (Engine.vb).
+' security, its SSPI token taken as given), serves one database held in a SQLite file, runs the
+' transactions that SqlTransaction asks for on it, and hands the SQL of batches and sp_executesql
+' calls to SQLite (Microsoft.Data.Sqlite) after the few rewrites the project's SQL needs (Engine.vb).
 ' Usage: dotnet SqlServer.dll PORT USER PASSWORD DATABASE_FILE [SCRIPT.sql ...]
 ' The database's name is the file's name without extension; the scripts build it when the file
 ' does not exist yet.
@@ -55,6 +55,8 @@ Module Program
                             tds.WriteMessage(4, session.Run(sql, New Dictionary(Of String, Object), False))
                         Case &H3 ' RPC
                             tds.WriteMessage(4, Rpc(message, session))
+                        Case &HE ' transaction manager request
+                            tds.WriteMessage(4, Transaction(message, session))
                         Case &H6 ' attention
                             Dim reply As New TdsWriter
                             reply.WriteDone(&HFD, &H20, 0)
@@ -133,6 +135,34 @@ Module Program
         End If
         reply.WriteDone(&HFD, 0, 0)
         Return Database.Open()
+    End Function
+
+    ''' <summary>
+    ''' Begin (5), commit (7) or rollback (8) of the transaction that a SqlTransaction asks for, run on
+    ''' the session's SQLite connection; the reply names the transaction by an 8-byte descriptor.
+    ''' </summary>
+    Private Function Transaction(message As Byte(), session As Engine.Session) As Byte()
+        Dim reader As New TdsReader(message)
+        reader.SkipAllHeaders()
+        Dim request = reader.ReadUInt16()
+        Dim reply As New TdsWriter
+        Dim descriptor = BitConverter.GetBytes(1L)
+        Try
+            session.Execute(If(request = 5, "BEGIN", If(request = 7, "COMMIT", "ROLLBACK")))
+        Catch ex As Exception
+            reply.WriteError(3902, ex.Message, 16)
+            reply.WriteDone(&HFD, 2, 0)
+            Return reply.ToArray()
+        End Try
+        reply.WriteToken(&HE3, Sub(w)
+                                   w.Write(CByte(If(request = 5, 8, If(request = 7, 9, 10))))
+                                   If request <> 5 Then w.Write(CByte(0))
+                                   w.Write(CByte(8))
+                                   w.Write(descriptor)
+                                   If request = 5 Then w.Write(CByte(0))
+                               End Sub)
+        reply.WriteDone(&HFD, 0, 0)
+        Return reply.ToArray()
     End Function
 
     ''' <summary>sp_executesql (procedure 10): the statement, its declarations, then the values.</summary>

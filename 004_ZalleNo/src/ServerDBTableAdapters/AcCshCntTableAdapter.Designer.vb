@@ -52,6 +52,16 @@ Namespace ServerDBTableAdapters
             End Get
         End Property
         
+        ''' <summary>
+        ''' The transaction that DeleteRecord and Insert run in, begun on the open connection, so that an
+        ''' import replaces a stored row in one step.
+        ''' </summary>
+        Friend WriteOnly Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Set
+                Me.CommandCollection(1).Transaction = value
+                Me.CommandCollection(0).Transaction = value
+            End Set
+        End Property
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ClearBeforeFill() As Boolean
