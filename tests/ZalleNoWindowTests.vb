@@ -130,6 +130,9 @@ Public Class ZalleNoWindowTests
             File.WriteAllBytes(Path.Combine(work, source & name), If(File.Exists(original), File.ReadAllBytes(original), {CByte(1)}))
         Next
         Directory.SetCurrentDirectory(work)
+        ' A database name typed and not yet saved goes into every new folder's file.
+        Dim saved = _ui.OnUi(Function() {_ui.Item(Of TextBox)("txtDbName").Text, _ui.Item(Of TextBox)("txtConnStr").Text})
+        SetOnUi(Sub() _ui.Item(Of TextBox)("txtDbName").Text = "Unsaved")
         Try
             Assert.Equal({"Port Range From 8101 To 8102 Created Successfully"}, range("8101", "8102"))
             For Each port In {"8101", "8102"}
@@ -138,6 +141,7 @@ Public Class ZalleNoWindowTests
                 Assert.Equal(File.ReadAllBytes(source & "ZalleNo.exe"), File.ReadAllBytes(folder & "\ZalleNo.exe"))
                 Dim config = File.ReadAllText(folder & "\ZalleNo.exe.config")
                 Assert.Contains("<value>" & port & "</value>", config)
+                Assert.Contains("<value>Unsaved</value>", config)
                 Assert.DoesNotContain("<value>8099</value>", config)
                 Dim shortcut = File.ReadAllLines(Environment.GetFolderPath(Environment.SpecialFolder.Startup) & "\ZalleNo " & port & ".lnk")
                 Assert.Contains("TargetPath=" & folder & "\ZalleNo.exe", shortcut)
@@ -148,6 +152,10 @@ Public Class ZalleNoWindowTests
             Assert.Contains("<value>8103</value>", File.ReadAllText(source & "ZalleNo\8103\ZalleNo.exe.config"))
             Assert.Contains("Folder - " & source & "ZalleNo\8101 Already Exist. Please Check.", _ui.OnUi(Function() _ui.Item(Of ListBox)("lstLog").Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()))
         Finally
+            SetOnUi(Sub()
+                        _ui.Item(Of TextBox)("txtDbName").Text = saved(0)
+                        _ui.Item(Of TextBox)("txtConnStr").Text = saved(1)
+                    End Sub)
             Directory.SetCurrentDirectory(home)
         End Try
     End Sub

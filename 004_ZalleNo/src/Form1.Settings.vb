@@ -383,7 +383,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' This works like SaveServerXML, but the port comes from sPort. It neither adds a missing
-    ''' sWinTrusted setting nor rewrites the connections file.
+    ''' sWinTrusted setting nor rewrites the connections file, and the values recorded as last
+    ''' saved stay those of the program's own file, from which each new folder's file is copied.
     ''' </summary>
     Private Sub SaveNewSocketServerXML(ByVal FullPath As String, ByVal sPort As String)
         Dim objReader As StreamReader
@@ -434,9 +435,6 @@ Partial Public Class Form1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-
-            sLastDatabase = txtDbName.Text
-            sLastPort = txtPort.Text
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
