@@ -62,6 +62,7 @@ Namespace ServerDBTableAdapters
                 Me.CommandCollection(0).Transaction = value
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ClearBeforeFill() As Boolean

@@ -89,6 +89,7 @@ Namespace ServerDBTableAdapters
                 Me.Adapter.InsertCommand.Transaction = value
             End Set
         End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ClearBeforeFill() As Boolean
